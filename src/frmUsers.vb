@@ -1,0 +1,20 @@
+Public Class frmUsers
+
+    Private Sub TblUsersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblUsersBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.TblUsersBindingSource.EndEdit()
+        Me.TblUsersTableAdapter.Update(Me.TicketDBDataSet.tblUsers)
+
+    End Sub
+
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.TblUsersTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
+        Me.TblUsersTableAdapter.Fill(Me.TicketDBDataSet.tblUsers)
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
