@@ -149,7 +149,7 @@ Partial Public Class frmAdmin
         Me.TblUsersDataGridView.Focus()
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Explorer1.ShowDialog()
+        OpenWinExplorer()
     End Sub
 
     Private Sub btnExplorer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExplorer.Click

@@ -299,6 +299,18 @@ Namespace My
                 Me("AY_StartMonth") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://registration.example/scripts/registration_code.php")> _
+        Public Property RegistrationAddress() As String
+            Get
+                Return CType(Me("RegistrationAddress"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("RegistrationAddress") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,174 @@
+Imports System.Data.OleDb
+
+Public Class frmMenu
+
+    Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TblEventTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
+        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
+        ' Yes/No fields are never empty, as in Access.
+        For Each col As String In New String() {"stsPermissions", "stsAsStuType", "blnSpare1", "blnSpare2"}
+            Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = False
+        Next
+        Me.TicketDBDataSet.tblEvent.chrEventStsColumn.DefaultValue = "ACTIVE"
+        chooseEvent()
+    End Sub
+
+    ''' <summary>
+    ''' The school, the licence banner and what an admin may change are set each time the menu
+    ''' comes back, as another user may have logged in or Admin may have changed them.
+    ''' </summary>
+    Private Sub frmMenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible = False Then Exit Sub
+        lblSchool.Text = My.Settings.SchoolName
+        Select Case My.Settings.Mode
+            Case "DEMO"
+                lblMode.Text = "**** DEMO MODE ****"
+                lblMode.Visible = True
+            Case "PO"
+                lblMode.Text = "**** PURCHASE ORDER MODE ****"
+                lblMode.Visible = True
+            Case Else
+                lblMode.Visible = False
+        End Select
+        dgvEvents.ReadOnly = Not wChkAdmin
+        dgvEvents.AllowUserToAddRows = wChkAdmin
+        dgvEvents.AllowUserToDeleteRows = False
+        btnSaveEvents.Enabled = wChkAdmin
+    End Sub
+
+    Private Sub frmMenu_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If My.Settings.Mode <> "DEMO" Then Exit Sub
+        RegDlgResponse = ""
+        dlgRegNow.ShowDialog()
+        Select Case RegDlgResponse
+            Case "Purchase"
+                Process.Start("http://www.vendor.example/index.php?do=catalog&c=software_&i=ticketing")
+            Case "Register"
+                Me.Hide()
+                frmRegPrompt.Show()
+        End Select
+    End Sub
+
+    Private Sub bsEvents_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsEvents.PositionChanged
+        chooseEvent()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the event under the cursor into memory; a new, unsaved row chooses none.
+    ''' </summary>
+    Private Sub chooseEvent()
+        wEventID = 0
+        Dim row As DataRowView = TryCast(bsEvents.Current, DataRowView)
+        If row Is Nothing Then Exit Sub
+        If row.IsNew Or row.Row.RowState = DataRowState.Added Then Exit Sub
+        putEventIntoMemory(row("lngzEventID"))
+    End Sub
+
+    Private Function eventChosen() As Boolean
+        If wEventID = 0 Then
+            MsgBox("No event selected")
+            Return False
+        End If
+        Return True
+    End Function
+
+    Private Function adminOnly() As Boolean
+        If wChkAdmin = False Then
+            MsgBox("Only an administrator may use this.")
+        End If
+        Return wChkAdmin
+    End Function
+
+    Private Sub btnSaveEvents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEvents.Click
+        Me.Validate()
+        Me.bsEvents.EndEdit()
+        For Each row As TicketDBDataSet.tblEventRow In Me.TicketDBDataSet.tblEvent.Rows
+            If row.RowState = DataRowState.Added Then row.dtmEventCreated = Now
+            If row.RowState <> DataRowState.Unchanged Then row.dtmEventUpdated = Now
+        Next
+        Try
+            Me.TblEventTableAdapter.Update(Me.TicketDBDataSet.tblEvent)
+        Catch ex As Exception
+            MsgBox("Problem writing to Events table. " & ex.Message)
+            Exit Sub
+        End Try
+        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
+        chooseEvent()
+    End Sub
+
+    Private Sub btnTicketing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTicketing.Click
+        If eventChosen() = False Then Exit Sub
+        wTandGo = False
+        Me.Hide()
+        frmTicketing.Show()
+    End Sub
+
+    Private Sub btnCheckIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckIn.Click
+        If eventChosen() = False Then Exit Sub
+        Me.Hide()
+        frmCheckIn.Show()
+    End Sub
+
+    Private Sub btnAttendees_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAttendees.Click
+        If eventChosen() = False Then Exit Sub
+        prevPgm = "frmMenu"
+        Me.Hide()
+        If wEventType = "IO" Then
+            frmAttendees2.Show()
+        Else
+            frmAttendees.Show()
+        End If
+    End Sub
+
+    Private Sub btnChaperones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChaperones.Click
+        If eventChosen() = False Then Exit Sub
+        frmChaperones.ShowDialog()
+    End Sub
+
+    Private Sub btnStudents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStudents.Click
+        Me.Hide()
+        frmStudents.Show()
+    End Sub
+
+    Private Sub btnAddStu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddStu.Click
+        prevPgm = "frmMenu"
+        wAddStuBarcode = ""
+        Me.Hide()
+        frmAddStu.Show()
+    End Sub
+
+    Private Sub btnAdmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdmin.Click
+        If adminOnly() = False Then Exit Sub
+        prevPgm = ""
+        TabPage = 0
+        Me.Hide()
+        frmAdmin.Show()
+    End Sub
+
+    Private Sub btnUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsers.Click
+        If adminOnly() = False Then Exit Sub
+        frmUsers.ShowDialog()
+    End Sub
+
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+        ShowTopicID(1, 10)
+    End Sub
+
+    ''' <summary>
+    ''' Logs the user out and ends the program; Session is cleared so the next start shows the
+    ''' registration prompt again where the mode asks for it.
+    ''' </summary>
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Dim conn As New OleDbConnection(My.Settings.TicketDBConnectionString1)
+        conn.Open()
+        Dim cmd As New OleDbCommand("UPDATE tblUserLog SET dtmLogout = ? WHERE lngzLoginKey = (SELECT MAX(lngzLoginKey) FROM tblUserLog WHERE chrLogUser = ?)", conn)
+        cmd.Parameters.AddWithValue("?", Now)
+        cmd.Parameters.AddWithValue("?", If(wUser, ""))
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        My.Settings.Session = False
+        My.Settings.Save()
+        Application.Exit()
+    End Sub
+
+End Class
