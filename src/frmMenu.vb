@@ -42,7 +42,8 @@ Public Class frmMenu
         dlgRegNow.ShowDialog()
         Select Case RegDlgResponse
             Case "Purchase"
-                Process.Start("http://www.vendor.example/index.php?do=catalog&c=software_&i=ticketing")
+                ' Mono's shell-execute of a URL never reaches xdg-open, so the URL goes to xdg-open itself.
+                Process.Start("xdg-open", "http://www.vendor.example/index.php?do=catalog&c=software_&i=ticketing")
             Case "Register"
                 Me.Hide()
                 frmRegPrompt.Show()

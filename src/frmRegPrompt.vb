@@ -184,7 +184,8 @@ Public Class frmRegPrompt
     End Sub
 
     Private Sub btnPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurchase.Click
-        Process.Start("http://www.vendor.example/index.php?do=catalog&c=software_&i=ticketing")
+        ' Mono's shell-execute of a URL never reaches xdg-open, so the URL goes to xdg-open itself.
+        Process.Start("xdg-open", "http://www.vendor.example/index.php?do=catalog&c=software_&i=ticketing")
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         My.Settings.Session = False

@@ -183,7 +183,8 @@ Public Class ins4Register
     End Sub
 
     Private Sub btnPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurchase.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/index.php?do=catalog&c=apps&i=ticketing")
+        ' Mono's shell-execute of a URL never reaches xdg-open, so the URL goes to xdg-open itself.
+        System.Diagnostics.Process.Start("xdg-open", "http://www.vendor.example/index.php?do=catalog&c=apps&i=ticketing")
     End Sub
 
     Private Sub GetMacAddress2()
