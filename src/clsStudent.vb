@@ -202,7 +202,8 @@ Public Class clsStudent
             mStuType = "chrStudentTYpe"
             mGrade = rdr("chrGrade")
             mPermission = rdr("chrPermission")
-            mHost = rdr("chrSpare")
+            ' chrSpare (the host) is Null for most students: CreateStudent leaves it unset.
+            mHost = rdr("chrSpare") & ""
             mDateCreated = rdr("dtmStuCreated")
             mDateUpdated = rdr("dtmStuUpdated")
             mRecStatus = "chrRecStatus"
@@ -240,7 +241,8 @@ Public Class clsStudent
             mStuType = "chrStudentTYpe"
             mGrade = rdr("chrGrade")
             mPermission = rdr("chrPermission")
-            mHost = rdr("chrSpare")
+            ' chrSpare (the host) is Null for most students: CreateStudent leaves it unset.
+            mHost = rdr("chrSpare") & ""
             mDateCreated = rdr("dtmStuCreated")
             mDateUpdated = rdr("dtmStuUpdated")
             mRecStatus = "chrRecStatus"
