@@ -247,10 +247,22 @@ Namespace Global.System.Data.OleDb
             Return Fill(dataSet.Tables(srcTable))
         End Function
 
-        ''' <summary>Rows are matched to columns by name and merged on the table's primary key.</summary>
+        ''' <summary>
+        ''' Rows are matched to columns by name and merged on the table's primary key. They go in one by one:
+        ''' after BeginLoadData's reset, Mono's bound BindingSource keeps position -1 and Current throws.
+        ''' </summary>
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             Dim rows As DataTable = Opened(SelectCommand, Function(c) c.Run())
-            dataTable.Load(rows.CreateDataReader())
+            For Each column As DataColumn In rows.Columns
+                If Not dataTable.Columns.Contains(column.ColumnName) Then dataTable.Columns.Add(column.ColumnName, column.DataType)
+            Next
+            For Each row As DataRow In rows.Rows
+                Dim values(dataTable.Columns.Count - 1) As Object
+                For Each column As DataColumn In rows.Columns
+                    values(dataTable.Columns(column.ColumnName).Ordinal) = row(column)
+                Next
+                dataTable.LoadDataRow(values, True)
+            Next
             Return rows.Rows.Count
         End Function
 
