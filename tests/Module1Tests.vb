@@ -44,4 +44,43 @@ Public Class Module1Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EventIsLoadedIntoMemoryOrLeftAlone()
+        Using TestDb.Fresh()
+            TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType, dtmEventDate, curFees1, curFees2, curFees3, chrFeel1Label, chrFees2Label, chrFees3Label, stsPermissions, stsAsStuType, blnSpare1, blnSpare2, chrEventSts) VALUES ('Prom', 'TA', ?, 5, 10, 0, 'ASB', 'Student', 'Other', True, False, True, False, 'ACTIVE')", #9/20/2026#)
+            Tickets.My.Settings.AY_StartMonth = 8
+            Assert.True(Module1.putEventIntoMemory(1))
+            Assert.Equal("Prom", Module1.wEventName)
+            Assert.Equal("2026", Module1.wEventYear)
+            Assert.Equal("5.0000", Module1.wFees1)
+            Assert.Equal("0.0000", Module1.wFees3)
+            Assert.Equal("Student", Module1.wFLabel2)
+            Assert.True(Module1.wPermsApply And Module1.wPreRegister)
+            Assert.False(Module1.wEnforceStuType Or Module1.wAllowGuests)
+            Assert.False(Module1.putEventIntoMemory(2))
+            Assert.Equal(1, Module1.wEventID)
+            Assert.Equal("Prom", Module1.wEventName)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DemoCopyWithMoreThan25StudentsIsFlagged()
+        Dim mode As String = Tickets.My.Settings.Mode
+        Using TestDb.Fresh()
+            For i As Integer = 1 To 25
+                TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode) VALUES ('2026', ?)", CStr(i))
+            Next
+            Tickets.My.Settings.Mode = "DEMO"
+            Module1.checkSts()
+            Assert.False(Module1.cheat)
+            TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode) VALUES ('2026', '26')")
+            Module1.checkSts()
+            Assert.True(Module1.cheat)
+            Tickets.My.Settings.Mode = "FULL"
+            Module1.checkSts()
+            Assert.False(Module1.cheat)
+        End Using
+        Tickets.My.Settings.Mode = mode
+    End Sub
+
 End Class
