@@ -125,6 +125,22 @@ Public Class frmMenu
         frmChaperones.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' In/out events report attendance by time ("Library"); other events pick a report from the list.
+    ''' </summary>
+    Private Sub btnReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReports.Click
+        If eventChosen() = False Then Exit Sub
+        wReportName = If(wEventType = "IO", "Library", "")
+        wReturnCode = "Cancel"
+        Using parms As New frmReportParms
+            parms.cboReport.Items.AddRange(New String() {"Attendees by Time", "Attendees by Last Name", "Detention Reminder", "Guest List"})
+            parms.cboReport.DropDownStyle = ComboBoxStyle.DropDownList
+            parms.cboReport.SelectedIndex = 0
+            parms.ShowDialog()
+            If wReturnCode = "OK" Then Call New frmReport().ShowReport(parms.cboReport.Text)
+        End Using
+    End Sub
+
     Private Sub btnStudents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStudents.Click
         Me.Hide()
         frmStudents.Show()
