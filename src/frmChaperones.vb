@@ -13,7 +13,9 @@ Public Class frmChaperones
 
     Private Sub frmChaperones_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblChaperoneTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
+        Me.TblChaperoneDataGridView.AllowUserToAddRows = False ' Mono's grid holds a new row begun on the empty table, which hides a filled row
         Me.TblChaperoneTableAdapter.Fill(Me.TicketDBDataSet.tblChaperone)
+        Me.TblChaperoneDataGridView.AllowUserToAddRows = True
         ' Fill loads every chaperone; this filter only hides other events' rows, and Update still
         ' saves changes to all of them.
         Me.bsChaperones.Filter = "nbrEventID = " & wEventID

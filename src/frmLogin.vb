@@ -146,6 +146,7 @@ Public Class frmLogin
 
     Private Sub frmLogin_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If CloseApp Then
+            CloseApp = False ' Mono's Application.Exit closes this form again
             My.Settings.Session = False
             My.Settings.Save()
             Application.Exit()

@@ -30,6 +30,7 @@ Partial Class frmMenu
         Me.bsEvents = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblEventTableAdapter = New Tickets.TicketDBDataSetTableAdapters.tblEventTableAdapter
         Me.dgvEvents = New System.Windows.Forms.DataGridView
+        Me.btnNewEvent = New System.Windows.Forms.Button
         Me.btnSaveEvents = New System.Windows.Forms.Button
         Me.colEventName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.colEventType = New System.Windows.Forms.DataGridViewComboBoxColumn
@@ -111,6 +112,8 @@ Partial Class frmMenu
         '
         'dgvEvents
         '
+        Me.dgvEvents.AllowUserToAddRows = False
+        Me.dgvEvents.AllowUserToDeleteRows = False
         Me.dgvEvents.AutoGenerateColumns = False
         Me.dgvEvents.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.dgvEvents.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -228,10 +231,20 @@ Partial Class frmMenu
         Me.colEventSts.Width = 75
         Me.colEventSts.Items.AddRange(New Object() {"ACTIVE", "INACTIVE"})
         '
+        'btnNewEvent
+        '
+        Me.btnNewEvent.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.btnNewEvent.Location = New System.Drawing.Point(8, 400)
+        Me.btnNewEvent.Name = "btnNewEvent"
+        Me.btnNewEvent.Size = New System.Drawing.Size(110, 30)
+        Me.btnNewEvent.TabIndex = 4
+        Me.btnNewEvent.Text = "&New Event"
+        Me.btnNewEvent.UseVisualStyleBackColor = False
+        '
         'btnSaveEvents
         '
         Me.btnSaveEvents.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.btnSaveEvents.Location = New System.Drawing.Point(8, 400)
+        Me.btnSaveEvents.Location = New System.Drawing.Point(124, 400)
         Me.btnSaveEvents.Name = "btnSaveEvents"
         Me.btnSaveEvents.Size = New System.Drawing.Size(110, 30)
         Me.btnSaveEvents.TabIndex = 4
@@ -366,6 +379,7 @@ Partial Class frmMenu
         Me.Controls.Add(Me.btnCheckIn)
         Me.Controls.Add(Me.btnTicketing)
         Me.Controls.Add(Me.btnSaveEvents)
+        Me.Controls.Add(Me.btnNewEvent)
         Me.Controls.Add(Me.dgvEvents)
         Me.Controls.Add(Me.lblEvents)
         Me.Controls.Add(Me.lblMode)
@@ -389,6 +403,7 @@ Partial Class frmMenu
     Friend WithEvents bsEvents As System.Windows.Forms.BindingSource
     Friend WithEvents TblEventTableAdapter As Tickets.TicketDBDataSetTableAdapters.tblEventTableAdapter
     Friend WithEvents dgvEvents As System.Windows.Forms.DataGridView
+    Friend WithEvents btnNewEvent As System.Windows.Forms.Button
     Friend WithEvents btnSaveEvents As System.Windows.Forms.Button
     Friend WithEvents colEventName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colEventType As System.Windows.Forms.DataGridViewComboBoxColumn

@@ -9,6 +9,9 @@ Public Class frmMenu
         For Each col As String In New String() {"stsPermissions", "stsAsStuType", "blnSpare1", "blnSpare2"}
             Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = False
         Next
+        For Each col As String In New String() {"curFees1", "curFees2", "curFees3"}
+            Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = 0D
+        Next
         Me.TicketDBDataSet.tblEvent.chrEventStsColumn.DefaultValue = "ACTIVE"
         chooseEvent()
     End Sub
@@ -31,8 +34,7 @@ Public Class frmMenu
                 lblMode.Visible = False
         End Select
         dgvEvents.ReadOnly = Not wChkAdmin
-        dgvEvents.AllowUserToAddRows = wChkAdmin
-        dgvEvents.AllowUserToDeleteRows = False
+        btnNewEvent.Enabled = wChkAdmin
         btnSaveEvents.Enabled = wChkAdmin
     End Sub
 
@@ -80,8 +82,13 @@ Public Class frmMenu
         Return wChkAdmin
     End Function
 
+    Private Sub btnNewEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewEvent.Click
+        Me.bsEvents.AddNew()
+        dgvEvents.Focus()
+    End Sub
+
     Private Sub btnSaveEvents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEvents.Click
-        Me.Validate()
+        dgvEvents.EndEdit()
         Me.bsEvents.EndEdit()
         For Each row As TicketDBDataSet.tblEventRow In Me.TicketDBDataSet.tblEvent.Rows
             If row.RowState = DataRowState.Added Then row.dtmEventCreated = Now

@@ -10,7 +10,9 @@ Public Class frmUserLogins
     Private Sub frmUserLogins_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so each fill replaces the table's rows instead of appending to
         ' them.
+        Me.TblUserLogDataGridView.AllowUserToAddRows = False ' Mono's grid holds a new row begun on the empty table, which hides a filled row
         Me.TblUserLogTableAdapter.Fill(Me.TicketDBDataSet.tblUserLog)
+        Me.TblUserLogDataGridView.AllowUserToAddRows = True
 
     End Sub
 
