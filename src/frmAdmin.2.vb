@@ -15,9 +15,8 @@ Partial Public Class frmAdmin
         Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
         Me.taTblUsers.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
 
-        Me.TblUsersDataGridView.AllowUserToAddRows = False ' Mono's grid holds a new row begun on the empty table, which hides a filled row
+        Me.TblUsersDataGridView.AllowUserToAddRows = False ' Mono's grid corrupts rows it adds itself to a bound table
         Me.taTblUsers.Fill(Me.TicketDBDataSet.tblUsers)
-        Me.TblUsersDataGridView.AllowUserToAddRows = True
 
 
         Me.taTblValues.Connection.ConnectionString = My.Settings.TicketDBConnectionString1

@@ -32,6 +32,7 @@ Partial Class frmChaperones
         Me.btnBack = New System.Windows.Forms.Button
         Me.NbrEventIDTextBox = New System.Windows.Forms.TextBox
         Me.btnSave = New System.Windows.Forms.Button
+        Me.btnAdd = New System.Windows.Forms.Button
         Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -115,6 +116,16 @@ Partial Class frmChaperones
         Me.btnSave.Text = "&Save and  Exit"
         Me.btnSave.UseVisualStyleBackColor = False
         '
+        'btnAdd
+        '
+        Me.btnAdd.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.btnAdd.Location = New System.Drawing.Point(4, 267)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(56, 25)
+        Me.btnAdd.TabIndex = 7
+        Me.btnAdd.Text = "&Add"
+        Me.btnAdd.UseVisualStyleBackColor = False
+        '
         'DataGridViewTextBoxColumn4
         '
         Me.DataGridViewTextBoxColumn4.DataPropertyName = "chrTeacherName"
@@ -176,6 +187,7 @@ Partial Class frmChaperones
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.SteelBlue
         Me.ClientSize = New System.Drawing.Size(254, 307)
+        Me.Controls.Add(Me.btnAdd)
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.NbrEventIDTextBox)
         Me.Controls.Add(Me.btnBack)
@@ -198,6 +210,7 @@ Partial Class frmChaperones
     Friend WithEvents bsChaperones As System.Windows.Forms.BindingSource
     Friend WithEvents TblChaperoneTableAdapter As Tickets.TicketDBDataSetTableAdapters.tblChaperoneTableAdapter
     Friend WithEvents TblChaperoneDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents btnBack As System.Windows.Forms.Button
     Friend WithEvents NbrEventIDTextBox As System.Windows.Forms.TextBox

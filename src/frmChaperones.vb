@@ -13,12 +13,12 @@ Public Class frmChaperones
 
     Private Sub frmChaperones_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblChaperoneTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
-        Me.TblChaperoneDataGridView.AllowUserToAddRows = False ' Mono's grid holds a new row begun on the empty table, which hides a filled row
+        Me.TblChaperoneDataGridView.AllowUserToAddRows = False ' Mono's grid corrupts rows it adds itself to a bound table
         Me.TblChaperoneTableAdapter.Fill(Me.TicketDBDataSet.tblChaperone)
-        Me.TblChaperoneDataGridView.AllowUserToAddRows = True
         ' Fill loads every chaperone; this filter only hides other events' rows, and Update still
         ' saves changes to all of them.
         Me.bsChaperones.Filter = "nbrEventID = " & wEventID
+        Me.TicketDBDataSet.tblChaperone.nbrEventIDColumn.DefaultValue = wEventID
         Me.NbrEventIDTextBox.Text = Module1.wEventID
 
         Me.Text = My.Settings.SchoolName
@@ -27,6 +27,14 @@ Public Class frmChaperones
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.NbrEventIDTextBox.Text = wEventID
+    End Sub
+
+    ''' <summary>
+    ''' A new chaperone row for the event, made current so it can be typed in.
+    ''' </summary>
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        Me.bsChaperones.AddNew()
+        Me.bsChaperones.Position = Me.bsChaperones.Count - 1
     End Sub
 
     Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click

@@ -84,6 +84,7 @@ Public Class frmMenu
 
     Private Sub btnNewEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewEvent.Click
         Me.bsEvents.AddNew()
+        Me.bsEvents.Position = Me.bsEvents.Count - 1
         dgvEvents.Focus()
     End Sub
 

@@ -10,9 +10,8 @@ Public Class frmUserLogins
     Private Sub frmUserLogins_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so each fill replaces the table's rows instead of appending to
         ' them.
-        Me.TblUserLogDataGridView.AllowUserToAddRows = False ' Mono's grid holds a new row begun on the empty table, which hides a filled row
+        Me.TblUserLogDataGridView.AllowUserToAddRows = False ' Mono's grid corrupts rows it adds itself to a bound table
         Me.TblUserLogTableAdapter.Fill(Me.TicketDBDataSet.tblUserLog)
-        Me.TblUserLogDataGridView.AllowUserToAddRows = True
 
     End Sub
 

@@ -10,9 +10,8 @@ Public Class frmUsers
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.TblUsersTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
-        Me.TblUsersDataGridView.AllowUserToAddRows = False ' Mono's grid holds a new row begun on the empty table, which hides a filled row
+        Me.TblUsersDataGridView.AllowUserToAddRows = False ' Mono's grid corrupts rows it adds itself to a bound table
         Me.TblUsersTableAdapter.Fill(Me.TicketDBDataSet.tblUsers)
-        Me.TblUsersDataGridView.AllowUserToAddRows = True
 
     End Sub
 
