@@ -14,6 +14,7 @@ Namespace My
         ''' form writes its control's value to the row as soon as it changes.
         ''' </summary>
         Private Sub writeOnChange(ByVal sender As Object, ByVal e As EventArgs)
+            boundForms.RemoveAll(Function(f) f.IsDisposed)
             For Each f As Form In System.Windows.Forms.Application.OpenForms
                 If Not boundForms.Contains(f) Then
                     boundForms.Add(f)
