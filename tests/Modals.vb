@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Answers the modal windows that the program opens while a test drives a form, as a user would.
-''' Each message box's text is kept in Messages and the box is answered with Reply (OK where it
-''' has only OK). A file dialog gets the next name from Files, or Cancel when none is left. Any
+''' Each message box's text is kept in Messages and the box is answered with Reply, or with its
+''' first button (OK, Yes) when Reply is None. A file dialog gets the next name from Files, or Cancel when none is left. Any
 ''' other dialog goes to Answer (which clicks its buttons), or is cancelled when there is none.
 ''' Use: <c>Using m As New Modals</c> ... <c>End Using</c>.
 ''' </summary>
@@ -10,7 +10,7 @@ Public NotInheritable Class Modals
 
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Files As New Queue(Of String)
-    Public Reply As DialogResult = DialogResult.Yes
+    Public Reply As DialogResult = DialogResult.None
     Public Answer As Action(Of Form)
 
     Private ReadOnly _timer As New Timer With {.Interval = 50}
@@ -37,8 +37,8 @@ Public NotInheritable Class Modals
             Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(f)))
-                Dim buttons As Object = f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
-                f.DialogResult = If(CType(buttons, MessageBoxButtons) = MessageBoxButtons.OK, DialogResult.OK, Reply)
+                Dim buttons() As Button = f.GetType().GetField("buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                f.DialogResult = If(Reply = DialogResult.None, buttons(0).DialogResult, Reply)
             ElseIf f.GetType().Name = "DialogForm" AndAlso FileName(f) IsNot Nothing Then
                 If Files.Count = 0 Then
                     f.DialogResult = DialogResult.Cancel
