@@ -37,8 +37,8 @@ Public NotInheritable Class Modals
             Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(f)))
-                Dim buttons() As Button = f.GetType().GetField("buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
-                f.DialogResult = If(Reply = DialogResult.None, buttons(0).DialogResult, Reply)
+                Dim buttons As MessageBoxButtons = f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                f.DialogResult = If(Reply <> DialogResult.None, Reply, If(buttons = MessageBoxButtons.YesNo Or buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
             ElseIf f.GetType().Name = "DialogForm" AndAlso FileName(f) IsNot Nothing Then
                 If Files.Count = 0 Then
                     f.DialogResult = DialogResult.Cancel
