@@ -44,8 +44,6 @@ Public Class frmConfirmSale
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        PrintDocument1.PrinterSettings.PrinterName = My.Settings.Printer
-
         Dim p As Boolean
 
         ' can be used to check printer is valid
@@ -56,6 +54,7 @@ Public Class frmConfirmSale
 
         ' send to print queue
         Try
+            If My.Settings.Printer <> "" Then PrintDocument1.PrinterSettings.PrinterName = My.Settings.Printer
             PrintDocument1.Print()
         Catch ex As Exception
             ' On a print error reprint mode is dropped and OK unlocked before the message.
