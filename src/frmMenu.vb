@@ -4,7 +4,6 @@ Public Class frmMenu
 
     Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblEventTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
-        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
         ' Yes/No fields are never empty, as in Access.
         For Each col As String In New String() {"stsPermissions", "stsAsStuType", "blnSpare1", "blnSpare2"}
             Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = False
@@ -13,15 +12,16 @@ Public Class frmMenu
             Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = 0D
         Next
         Me.TicketDBDataSet.tblEvent.chrEventStsColumn.DefaultValue = "ACTIVE"
-        chooseEvent()
     End Sub
 
     ''' <summary>
-    ''' The school, the licence banner and what an admin may change are set each time the menu
-    ''' comes back, as another user may have logged in or Admin may have changed them.
+    ''' The events, the school, the licence banner and what an admin may change are set each time
+    ''' the menu comes back, as another user may have logged in or Admin may have changed them.
     ''' </summary>
     Private Sub frmMenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Me.Visible = False Then Exit Sub
+        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
+        chooseEvent()
         lblSchool.Text = My.Settings.SchoolName
         Select Case My.Settings.Mode
             Case "DEMO"

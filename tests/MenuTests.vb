@@ -18,11 +18,35 @@ Public Class MenuTests
                 Assert.Equal(2, Tickets.Module1.wEventID)
                 Assert.Equal("IO", Tickets.Module1.wEventType)
                 f.btnExit.PerformClick()
+                Application.DoEvents() ' Application.Exit left a quit that would end the next modal loop at once
             End Using
             Assert.False(s.Session)
             Dim r As Object = TestDb.Sql("SELECT dtmLogout FROM tblUserLog")
             Assert.True(r.Read())
             Assert.IsType(Of Date)(r(0))
+        End Using
+        s.Mode = mode
+    End Sub
+
+    <Fact>
+    Public Sub MenuRereadsItsEventsWhenItComesBack()
+        Dim s As Tickets.My.MySettings = Tickets.My.MySettings.Default
+        Dim mode As String = s.Mode
+        Using TestDb.Fresh()
+            For Each name As String In New String() {"Prom", "Dance", "Library"}
+                TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType) VALUES (?, 'TA')", name)
+            Next
+            s.Mode = "FULL"
+            Using f As New Tickets.frmMenu
+                f.Show()
+                f.Hide()
+                TestDb.Sql("DELETE FROM tblEvent WHERE chrEventName = 'Prom'")
+                Tickets.Module1.putEventIntoMemory(3)
+                f.Show()
+                Assert.Equal(2, f.bsEvents.Count)
+                Assert.Equal("Dance", f.bsEvents.Current("chrEventName"))
+                Assert.Equal("Dance", Tickets.Module1.wEventName)
+            End Using
         End Using
         s.Mode = mode
     End Sub
