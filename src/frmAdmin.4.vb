@@ -483,7 +483,7 @@ errHandler:
         Dim tDate As String
         '---------------------------------------------------------END DATE PROCESSING-----------------------------------
 
-        Dim path As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Dim path As String = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)).FullName
 
         ' The short date must contain two slashes. A culture without them makes IndexOf return -1
         ' and Remove throw. A M/d/yyyy date loses both slashes.
