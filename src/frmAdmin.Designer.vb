@@ -610,7 +610,7 @@ Partial Class frmAdmin
         Me.lblAYSTMM.Name = "lblAYSTMM"
         Me.lblAYSTMM.Size = New System.Drawing.Size(137, 13)
         Me.lblAYSTMM.TabIndex = 5
-        Me.lblAYSTMM.Text = "Academic Year End Month:"
+        Me.lblAYSTMM.Text = "Academic Year Start Month:"
         '
         'lblSchool
         '
