@@ -68,7 +68,7 @@ Module Module1
     Private Const RegistryKey As String = "Software\Tickets"
 
     ''' <summary>
-    ''' The database chosen in Admin is kept in the registry as well (connString), so settings reset
+    ''' The database chosen in Admin or at start is kept in the registry as well (connString), so settings reset
     ''' by an upgraded .config are pointed back at it. The table adapters start from the same setting.
     ''' Returns 0, or 1 when the swap fails.
     ''' </summary>
@@ -204,9 +204,11 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Sets cheat when a DEMO copy already holds more than the 25 students it allows.
+    ''' Sets cheat when a DEMO copy already holds more than the 25 students it allows. With no
+    ''' database file it leaves cheat as it is, for frmLogin's CheckDatabase to ask for the file.
     ''' </summary>
     Public Sub checkSts()
+        If Not File.Exists(My.Settings.TicketDBConnectionString1.Split("="c)(2).Replace("""", "")) Then Exit Sub
         cheat = False
         If My.Settings.Mode <> "DEMO" Then Exit Sub
         Dim conn As New OleDbConnection(My.Settings.TicketDBConnectionString1)

@@ -238,6 +238,7 @@ Public Class frmLogin
                 Try
                     My.Settings.TicketDBConnectionString1 = tmpstr
                     My.Settings.Save()
+                    WriteRegistry("connString", tmpstr)
                     MsgBox("Database change successful", MsgBoxStyle.Information)
                 Catch
                     MsgBox("Database change failed", MsgBoxStyle.Exclamation)
