@@ -96,6 +96,19 @@ Public Class DataTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ADeletedTicketNumberIsNotGivenAgain()
+        Using TestDb.Fresh()
+            SellTicket()
+            ' frmAttendees' delete; the next sale takes a new number, as with Jet's AutoNumber.
+            TestDb.Sql("DELETE FROM tblTransaction WHERE lngzTicketID = 1")
+            SellTicket()
+            Dim ticket As Object = TestDb.Sql("SELECT lngzTicketId FROM tblTransaction")
+            Assert.True(ticket.Read())
+            Assert.Equal(2, CInt(ticket(0)))
+        End Using
+    End Sub
+
     ' A ticket as frmAdmin.4 records it: the student with a quoted '?' grade, then the amount as
     ' currency text and the time as text inside the SQL.
     Private Shared Sub SellTicket()
