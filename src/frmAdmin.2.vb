@@ -433,18 +433,18 @@ ErrHand:
         Select Case purpose
             Case "Connect"
                 prompt = "Select Tickets database"
-                fileType = "Access database|*.MDB"
+                fileType = "Access database|*.MDB;*.mdb"
             Case "Pictures"
 
             Case "LoadEvent"
                 prompt = "Select Event Student Data"
-                fileType = "Excel .csv files|*.CSV"
+                fileType = "Excel .csv files|*.CSV;*.csv"
             Case "UploadChanges"
                 prompt = "Select Student Permissions or Student Type Data"
-                fileType = "Excel .csv files|*.CSV"
+                fileType = "Excel .csv files|*.CSV;*.csv"
             Case Else
                 prompt = "Select Student Data"
-                fileType = "Excel .csv files|*.CSV"
+                fileType = "Excel .csv files|*.CSV;*.csv"
         End Select
         fe.Filter = fileType 'csv is the extension for the flat file.
         's sets the filter. In our case, the extension

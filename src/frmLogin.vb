@@ -254,7 +254,7 @@ Public Class frmLogin
         Dim Dlg1 As New OpenFileDialog()
         Dim tmpstr As String = "Select Tickets database"
         Dim tmpstr1 As String
-        tmpstr1 = "Access database" & "|*.MDB"
+        tmpstr1 = "Access database" & "|*.MDB;*.mdb"
         Dlg1.Filter = tmpstr1
         Dlg1.Title = tmpstr
 
