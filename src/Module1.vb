@@ -140,17 +140,19 @@ Module Module1
     ''' <summary>
     ''' The school year is named by the calendar year in which it starts: a date in or after
     ''' AY_StartMonth belongs to that year's school year, an earlier date to the year before.
+    ''' An event with no date belongs to the current school year.
     ''' </summary>
-    Public Function EventYear(ByVal eventDate As Date) As String
-        If eventDate.Month >= My.Settings.AY_StartMonth Then
-            Return CStr(eventDate.Year)
+    Public Function EventYear(ByVal eventDate As String) As String
+        Dim d As Date = If(eventDate = "", Today, CDate(eventDate))
+        If d.Month >= My.Settings.AY_StartMonth Then
+            Return CStr(d.Year)
         Else
-            Return CStr(eventDate.Year - 1)
+            Return CStr(d.Year - 1)
         End If
     End Function
 
     Public Function SchoolYear() As String
-        Return EventYear(Today)
+        Return EventYear(CStr(Today))
     End Function
 
     ''' <summary>
@@ -184,7 +186,7 @@ Module Module1
             wEventID = rdr("lngzEventID")
             wEventName = rdr("chrEventName") & ""
             wEventDate = If(IsDBNull(rdr("dtmEventDate")), "", CStr(rdr("dtmEventDate")))
-            wEventYear = If(wEventDate = "", SchoolYear(), EventYear(wEventDate))
+            wEventYear = EventYear(wEventDate)
             wEventType = rdr("chrEventType") & ""
             wEventSts = rdr("chrEventSts") & ""
             wFees1 = If(IsDBNull(rdr("curFees1")), "0.0000", CStr(rdr("curFees1")))

@@ -12,6 +12,7 @@ Public Class frmMenu
             Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = 0D
         Next
         Me.TicketDBDataSet.tblEvent.chrEventStsColumn.DefaultValue = "ACTIVE"
+        Me.TicketDBDataSet.tblEvent.chrEventTypeColumn.DefaultValue = "TA"
     End Sub
 
     ''' <summary>

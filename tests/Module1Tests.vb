@@ -10,6 +10,7 @@ Public Class Module1Tests
             Tickets.My.Settings.AY_StartMonth = 8
             Assert.Equal("2025", Module1.EventYear(#7/31/2026#))
             Assert.Equal("2026", Module1.EventYear(#8/1/2026#))
+            Assert.Equal(Module1.SchoolYear(), Module1.EventYear(""))
             Tickets.My.Settings.AY_StartMonth = Today.Month
             Assert.Equal(CStr(Today.Year), Module1.SchoolYear())
             Tickets.My.Settings.AY_StartMonth = Today.Month + 1
