@@ -11,7 +11,9 @@ Namespace My
         ''' <summary>
         ''' The forms set bound text boxes and then end the edit, which reads the boxes back into
         ''' the row; Mono's binding source does not read them back, so every binding of an open
-        ''' form writes its control's value to the row as soon as it changes.
+        ''' form writes its control's value to the row as soon as it changes. Mono's binding source also
+        ''' raises CurrentChanged and PositionChanged before the boxes show the new row, so each binding
+        ''' manager first shows the new row in its boxes, as Windows does before the forms' handlers run.
         ''' </summary>
         Private Sub writeOnChange(ByVal sender As Object, ByVal e As EventArgs)
             boundForms.RemoveAll(Function(f) f.IsDisposed)
@@ -23,12 +25,29 @@ Namespace My
             Next
         End Sub
 
-        Private Sub writeOnChange(ByVal parent As Control)
+        ' Friend, so the tests join a form to the shim as the program does.
+        Friend Shared Sub writeOnChange(ByVal parent As Control)
             For Each b As Binding In parent.DataBindings
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                If b.BindingManagerBase IsNot Nothing Then showRowFirst(b.BindingManagerBase)
             Next
             For Each c As Control In parent.Controls
                 writeOnChange(c)
+            Next
+        End Sub
+
+        Private Shared Sub showRowFirst(ByVal manager As BindingManagerBase)
+            Dim show As EventHandler = AddressOf showRow
+            For Each name As String In New String() {"onCurrentChangedHandler", "onPositionChangedHandler"}
+                Dim field As Reflection.FieldInfo = GetType(BindingManagerBase).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim handlers As [Delegate] = field.GetValue(manager)
+                If handlers Is Nothing OrElse Not handlers.GetInvocationList()(0).Equals(show) Then field.SetValue(manager, [Delegate].Combine(show, handlers))
+            Next
+        End Sub
+
+        Private Shared Sub showRow(ByVal sender As Object, ByVal e As EventArgs)
+            For Each b As Binding In CType(sender, BindingManagerBase).Bindings
+                b.ReadValue()
             Next
         End Sub
     End Class
