@@ -307,7 +307,7 @@ Partial Class frmRefund
         '
         'ChrCheckedInCheckBox
         '
-        Me.ChrCheckedInCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsQryAttendees, "chrCheckedIn", True))
+        Me.ChrCheckedInCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsQryAttendees, "chrCheckedIn", True))
         Me.ChrCheckedInCheckBox.FlatAppearance.BorderColor = System.Drawing.Color.SteelBlue
         Me.ChrCheckedInCheckBox.FlatAppearance.BorderSize = 0
         Me.ChrCheckedInCheckBox.FlatAppearance.CheckedBackColor = System.Drawing.Color.SteelBlue
