@@ -131,7 +131,9 @@ Public Class frmMenu
 
     Private Sub btnChaperones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChaperones.Click
         If eventChosen() = False Then Exit Sub
-        frmChaperones.ShowDialog()
+        Using chaperones As New frmChaperones
+            chaperones.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
