@@ -22,8 +22,7 @@ Public Class frmZZZ
         My.Settings.FirstTime = cbFirstTime.Checked
         My.Settings.Registered = cbRegistered.Checked
         My.Settings.Mode = cboMode.Text
-        ' Parses the picker's short-format text with the current culture, as loadScreen writes it
-        ' with CStr.
+        ' Parses the picker's short-format text with the current culture, as loadScreen writes it.
         My.Settings.InstallDate = CDate(DateTimePicker1.Text)
 
         'Code to allow Demo mode to be reset.
@@ -45,7 +44,7 @@ Public Class frmZZZ
 
         If cboClearRegNo.Text = "Yes" Then
             My.Settings.RegNumber = ""
-            WriteRegistry("Regno", "")
+            WriteRegistry("RegNo", "")
             ' Runs after the Mode write above, so clearing the number always leaves the registry
             ' Mode as NEW.
             WriteRegistry("Mode", "NEW")
@@ -74,7 +73,7 @@ Public Class frmZZZ
         cboClearUser.Text = "No"
         cboClearMac.Text = "No"
         cboClearRegNo.Text = "No"
-        DateTimePicker1.Text = CStr(My.Settings.InstallDate)
+        DateTimePicker1.Text = My.Settings.InstallDate.ToShortDateString
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
@@ -88,7 +87,7 @@ Public Class frmZZZ
 
     Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
         'Code to allow Demo mode to be reset.
-        WriteRegistry("Regno", "")
+        WriteRegistry("RegNo", "")
         WriteRegistry("School", "")
         WriteRegistry("LicUser", "")
         WriteRegistry("Mode", "")
