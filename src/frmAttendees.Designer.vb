@@ -617,6 +617,7 @@ Partial Class frmAttendees
         Me.CurAmountPaidTextBox.Size = New System.Drawing.Size(38, 13)
         Me.CurAmountPaidTextBox.TabIndex = 92
         Me.CurAmountPaidTextBox.TabStop = False
+        Me.CurAmountPaidTextBox.Visible = False
         '
         'frmAttendees
         '
