@@ -18,6 +18,7 @@ Public Class MenuTests
                 Assert.Equal(2, Tickets.Module1.wEventID)
                 Assert.Equal("IO", Tickets.Module1.wEventType)
                 f.btnExit.PerformClick()
+                Application.DoEvents() ' takes the quit message Exit posts, which would end the next test's dialog
             End Using
             Assert.False(s.Session)
             Dim r As Object = TestDb.Sql("SELECT dtmLogout FROM tblUserLog")
