@@ -114,10 +114,12 @@ Module Module1
 
     ''' <summary>
     ''' A short beep whose pitch tells the code apart: 1 sold or admitted, 6 logged in, 9 checked
-    ''' out, 3, 4 and 5 errors; 0 is silent. Nothing plays when Sounds is "Off".
+    ''' out, 3, 4 and 5 errors; 0 is silent. Nothing plays when Sounds is "Off", nor on a Linux
+    ''' machine with no sound device (no /dev/snd), where Mono's player would spin for ever.
     ''' </summary>
     Public Sub PlaySound(ByVal code As String)
         If My.Settings.Sounds <> "On" Or code = "0" Then Exit Sub
+        If Environment.OSVersion.Platform = PlatformID.Unix And Not Directory.Exists("/dev/snd") Then Exit Sub
         Dim hz As Integer = 440 + 110 * Val(code)
         Dim rate As Integer = 8000, n As Integer = rate \ 5
         Dim ms As New MemoryStream
@@ -133,7 +135,7 @@ Module Module1
             Dim player As New System.Media.SoundPlayer(ms)
             player.Play()
         Catch
-            ' A machine with no sound device stays silent.
+            ' A sound the player cannot play stays silent.
         End Try
     End Sub
 
