@@ -52,4 +52,29 @@ Public Class AttendeesTests
         Tickets.Module1.wEventID = eventID
     End Sub
 
+    <Fact>
+    Public Sub InOutListChecksOutTheSelectedStudentWhoHasNotLeft()
+        Dim eventID As Integer = Tickets.Module1.wEventID
+        Using TestDb.Fresh()
+            TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType) VALUES ('Library', 'IO')")
+            TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode, chrFirstName, chrLastName) VALUES ('2026', '1', 'ANN', 'LEE'), ('2026', '2', 'BOB', 'RAY')")
+            ' LEE has left; RAY, with no check-out time, is still in.
+            TestDb.Sql("INSERT INTO tblTransaction (nbrStudentKey, nbrEventID, chrCheckedIn, dtmTxCreated, dtmTxUpdated, curRefundAmount, chrTxRecSts) VALUES (1, 1, True, ?, ?, 40, 'INACTIVE'), (2, 1, True, ?, NULL, NULL, 'ACTIVE')", Now.AddMinutes(-50), Now.AddMinutes(-10), Now.AddMinutes(-20))
+            Tickets.Module1.wEventID = 1
+            Using list As New Tickets.frmAttendees2
+                list.Show()
+                Tickets.My.MyApplication.writeOnChange(list)
+                list.QryAttendeesDataGridView.CurrentCell = list.QryAttendeesDataGridView.Rows(1).Cells(0)
+                Assert.True(list.btnCheckout.Enabled)
+                list.btnCheckout.PerformClick()
+                list.closeBtn = True
+            End Using
+            Dim r As Object = TestDb.Sql("SELECT chrTxRecSts, curRefundAmount FROM tblTransaction WHERE nbrStudentKey = 2")
+            Assert.True(r.Read())
+            Assert.Equal("INACTIVE", r(0))
+            Assert.InRange(CDec(r(1)), 20D, 21D) ' minutes since the check-in, shown to the minute
+        End Using
+        Tickets.Module1.wEventID = eventID
+    End Sub
+
 End Class

@@ -29,11 +29,20 @@ Namespace My
         Friend Shared Sub writeOnChange(ByVal parent As Control)
             For Each b As Binding In parent.DataBindings
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                AddHandler b.Parse, AddressOf emptyIsNull
                 If b.BindingManagerBase IsNot Nothing Then showRowFirst(b.BindingManagerBase)
             Next
             For Each c As Control In parent.Controls
                 writeOnChange(c)
             Next
+        End Sub
+
+        ''' <summary>
+        ''' An empty box writes Null to a date or number column, as on Windows; Mono would parse ""
+        ''' as a date of its own, or fail on a number.
+        ''' </summary>
+        Private Shared Sub emptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
         End Sub
 
         Private Shared Sub showRowFirst(ByVal manager As BindingManagerBase)
