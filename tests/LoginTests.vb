@@ -4,7 +4,6 @@ Public Class LoginTests
     Public Sub LoginRefusesWrongAndInactiveUsersAndLogsAGoodOne()
         Dim s As Tickets.My.MySettings = Tickets.My.MySettings.Default
         Dim saved() As Object = {s.RunMode, s.FirstTime, s.Mode, s.Session, Tickets.Module1.wUser, Tickets.Module1.wChkAdmin}
-        Application.DoEvents() ' takes the quit an earlier test's Application.Exit left, which would end the next message box at once
         Using db As TestDb = TestDb.Fresh(), m As New Modals
             ' A user added in Users has no status until Admin makes it active.
             TestDb.Sql("INSERT INTO tblUsers (chrUserName, chrPassword, blnAdmin, chrStatus) VALUES ('newbie', 'pw', ?, ?)", DBNull.Value, DBNull.Value)

@@ -18,7 +18,6 @@ Public Class MenuTests
                 Assert.Equal(2, Tickets.Module1.wEventID)
                 Assert.Equal("IO", Tickets.Module1.wEventType)
                 f.btnExit.PerformClick()
-                Application.DoEvents() ' Application.Exit left a quit that would end the next modal loop at once
             End Using
             Assert.False(s.Session)
             Dim r As Object = TestDb.Sql("SELECT dtmLogout FROM tblUserLog")

@@ -18,6 +18,7 @@ Public NotInheritable Class Modals
 
     Public Sub New(Optional ByVal answer As Action(Of Form) = Nothing)
         Me.Answer = answer
+        Application.DoEvents() ' takes a quit an earlier Application.Exit left, which would end the next modal loop at once
         AddHandler _timer.Tick, AddressOf Tick
         _timer.Start()
     End Sub

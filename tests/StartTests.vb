@@ -7,7 +7,6 @@ Public Class StartTests
 
     ''' <summary>A start changes settings and the registry; each test puts them back.</summary>
     Public Sub New()
-        Application.DoEvents() ' takes the quit an earlier test's Application.Exit left, which would end the next modal window at once
         For Each p As Configuration.SettingsProperty In s.Properties
             _settings(p.Name) = s(p.Name)
         Next
