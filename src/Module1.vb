@@ -167,7 +167,10 @@ Module Module1
         Dim folder As String = My.Settings.FilesPathName & "Pictures" & year
         If Not Directory.Exists(folder) Then Return ""
         If sample = False And barcode = "" Then Return ""
-        If sample = False And My.Settings.PictureMatch Then Return Path.Combine(folder, barcode & ".jpg")
+        If sample = False And My.Settings.PictureMatch Then
+            Dim named As String = Path.Combine(folder, barcode & ".jpg")
+            Return If(File.Exists(named), named, "")
+        End If
         Dim found As String() = Directory.GetFiles(folder, If(sample, "*", "*" & barcode & "*") & ".jpg")
         If found.Length = 0 Then Return ""
         Return found(0)

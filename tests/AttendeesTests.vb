@@ -32,6 +32,10 @@ Public Class AttendeesTests
                     Dim refund As Tickets.frmRefund = Application.OpenForms.OfType(Of Tickets.frmRefund)().Single()
                     Tickets.My.MyApplication.writeOnChange(refund)
                     refund.cboRefund.SelectedIndex = 1
+                    refund.cboRefund.SelectedIndex = 0
+                    Assert.Equal("Select refund reason", refund.tbMsg.Text)
+                    Assert.False(refund.btnOkay.Enabled)
+                    refund.cboRefund.SelectedIndex = 1
                     refund.btnOkay.PerformClick()
                 Next
                 Assert.Equal({"Invalid password"}, m.Messages)

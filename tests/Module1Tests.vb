@@ -33,7 +33,9 @@ Public Class Module1Tests
             Assert.Equal("", Module1.picLocation("123456", False, "2026"))
             Tickets.My.Settings.UsePictures = True
             Tickets.My.Settings.PictureMatch = True
-            Assert.Equal(Path.Combine(folder, "123456.jpg"), Module1.picLocation("123456", False, "2026"))
+            Assert.Equal(Path.Combine(folder, "smith_123456.jpg"), Module1.picLocation("smith_123456", False, "2026"))
+            ' Mono's picture box fails on a file that is not there.
+            Assert.Equal("", Module1.picLocation("123456", False, "2026"))
             Tickets.My.Settings.PictureMatch = False
             Assert.Equal(Path.Combine(folder, "smith_123456.jpg"), Module1.picLocation("123456", False, "2026"))
             Assert.Equal("", Module1.picLocation("999", False, "2026"))

@@ -21,4 +21,60 @@ Public Class StudentsSaveTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShowingAStudentKeepsItsDatesAndShowsItsPictureOrNone()
+        Dim s As Tickets.My.MySettings = Tickets.My.MySettings.Default
+        Dim saved As Object() = {s.UsePictures, s.PictureMatch, s.FilesPathName}
+        Using TestDb.Fresh()
+            s.FilesPathName = PicturesFolder("100", "300")
+            s.UsePictures = True
+            s.PictureMatch = True
+            Dim created As Date = #12/1/2026 11:13:01 AM#
+            For Each id As String In {"100", "200", "300"}
+                TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode, chrFirstName, chrLastName, chrRecStatus, dtmStuCreated) VALUES (?, ?, 'ANN', ?, 'ACTIVE', ?)", Tickets.SchoolYear(), id, "LEE" & id, created.AddDays(CInt(id)))
+            Next
+            ' As under the program's message loop, a picture loaded in the background is only taken in between events.
+            Dim context As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+            Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+            Using f As New Tickets.frmStudents
+                f.Show()
+                Tickets.My.MyApplication.writeOnChange(f)
+                ' 300's picture is asked for while 100's is still loading.
+                For Each row As Integer In {1, 0, 2}
+                    f.bsStudents.Position = row
+                    Dim picture As String = IO.Path.Combine(s.FilesPathName & "Pictures" & Tickets.SchoolYear(), f.NbrBarcodeTextBox.Text & ".jpg")
+                    Assert.Equal(If(row = 1, "", picture), f.PictureBox1.ImageLocation)
+                    Assert.Equal(row <> 1, f.PictureBox1.Image IsNot Nothing)
+                Next
+                ' Find leaves fewer students than the row shown; Show all brings them back.
+                f.cboFilter.Text = "Last Name"
+                f.tbFindVal.Text = "LEE1"
+                TicketingTests.PressEnter(f.tbFindVal)
+                Assert.Equal(1, f.TblStudentDataGridView.Rows.Count)
+                Assert.EndsWith("100.jpg", f.PictureBox1.ImageLocation)
+                f.cboFilter.Text = "Show all"
+                Assert.Equal(3, f.TblStudentDataGridView.Rows.Count)
+                For Each student As Tickets.TicketDBDataSet.tblStudentRow In f.TicketDBDataSet.tblStudent
+                    Assert.Equal(created.AddDays(CInt(student.nbrBarcode)), student.dtmStuCreated)
+                Next
+                f.CloseBtn = True
+            End Using
+            Threading.SynchronizationContext.SetSynchronizationContext(context)
+        End Using
+        IO.Directory.Delete(s.FilesPathName, True)
+        s.UsePictures = saved(0) : s.PictureMatch = saved(1) : s.FilesPathName = saved(2)
+    End Sub
+
+    ''' <summary>A new FilesPathName folder whose Pictures folder for this school year holds a picture named by each ID.</summary>
+    Friend Shared Function PicturesFolder(ByVal ParamArray ids() As String) As String
+        Dim root As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName()) & IO.Path.DirectorySeparatorChar
+        Dim folder As String = IO.Directory.CreateDirectory(root & "Pictures" & Tickets.SchoolYear()).FullName
+        For Each id As String In ids
+            Using picture As New Drawing.Bitmap(8, 8)
+                picture.Save(IO.Path.Combine(folder, id & ".jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        Return root
+    End Function
+
 End Class

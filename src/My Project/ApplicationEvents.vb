@@ -25,12 +25,20 @@ Namespace My
             Next
         End Sub
 
+        Private Shared showing As New HashSet(Of Binding)
+        Private Shared positionKept As New HashSet(Of BindingManagerBase)
+
         ' Friend, so the tests join a form to the shim as the program does.
         Friend Shared Sub writeOnChange(ByVal parent As Control)
             For Each b As Binding In parent.DataBindings
-                b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-                AddHandler b.Parse, AddressOf emptyIsNull
+                AddHandler b.Format, AddressOf showWithoutWriting
+                AddHandler b.BindingComplete, AddressOf shown
+                AddHandler b.Parse, AddressOf parseAsWindows
+                ' Mono's Binding drops the formattingEnabled that the designer passes.
+                b.FormattingEnabled = True
+                If b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
                 If b.BindingManagerBase IsNot Nothing Then showRowFirst(b.BindingManagerBase)
+                If positionKept.Add(b.BindingManagerBase) AndAlso TypeOf b.DataSource Is BindingSource Then keepPositionInList(b.BindingManagerBase, b.DataSource)
             Next
             For Each c As Control In parent.Controls
                 writeOnChange(c)
@@ -38,11 +46,52 @@ Namespace My
         End Sub
 
         ''' <summary>
-        ''' An empty box writes Null to a date or number column, as on Windows; Mono would parse ""
-        ''' as a date of its own, or fail on a number.
+        ''' A binding that shows the row in its control writes nothing back until the control shows
+        ''' it, as on Windows; else the formatted text (a date cut to the minute) would be written
+        ''' into every row shown. A value with no format string is shown through its type converter,
+        ''' as on Windows, where Mono would use its full ToString.
         ''' </summary>
-        Private Shared Sub emptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
-            If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+        Private Shared Sub showWithoutWriting(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            Dim b As Binding = sender
+            If b.FormatString = "" AndAlso e.DesiredType Is GetType(String) AndAlso e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) Then
+                e.Value = ComponentModel.TypeDescriptor.GetConverter(e.Value).ConvertToString(e.Value)
+            End If
+            If b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged AndAlso showing.Add(b) Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        End Sub
+
+        Private Shared Sub shown(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+            If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso showing.Remove(sender) Then CType(sender, Binding).DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        End Sub
+
+        ''' <summary>
+        ''' As on Windows, an empty box writes Null to a date or number column, a number is read with
+        ''' the culture's currency sign and separators ("$.00" is 0), and text that is not a value of
+        ''' the column is not written. Mono would parse "" as a date of its own, and fail on the rest.
+        ''' </summary>
+        Private Shared Sub parseAsWindows(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If Not TypeOf e.Value Is String OrElse e.DesiredType Is GetType(String) Then Exit Sub
+            Dim number As Decimal
+            Dim code As TypeCode = Type.GetTypeCode(e.DesiredType)
+            If CStr(e.Value) = "" Then
+                e.Value = DBNull.Value
+            ElseIf code >= TypeCode.SByte AndAlso code <= TypeCode.Decimal AndAlso Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Any, Nothing, number) Then
+                e.Value = Convert.ChangeType(number, e.DesiredType)
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' When a filter leaves fewer rows than the current position, Mono's list manager fails on
+        ''' the row past the end, and the grid never hears of the filter; so the position first goes
+        ''' to the last row, as on Windows.
+        ''' </summary>
+        Private Shared Sub keepPositionInList(ByVal manager As BindingManagerBase, ByVal source As BindingSource)
+            Dim events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(source)
+            Dim key As Object = GetType(BindingSource).GetField("ListChangedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+            Dim position As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim keep As ComponentModel.ListChangedEventHandler = Sub(sender, e)
+                                                                     If e.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso manager.Position >= source.Count Then position.SetValue(manager, source.Count - 1)
+                                                                 End Sub
+            events(key) = [Delegate].Combine(keep, events(key))
         End Sub
 
         Private Shared Sub showRowFirst(ByVal manager As BindingManagerBase)
