@@ -347,6 +347,9 @@ Partial Public Class frmAdmin
         End If
     End Sub
     Private Sub cbPictures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPictures.Click
+        ' Saved first, so the run goes on with it and picLocation offers a sample at once.
+        My.Settings.UsePictures = cbPictures.Checked
+        My.Settings.Save()
         If cbPictures.Checked = False Then
             btnPics.Enabled = False
             PictureBox1.ImageLocation = Module1.picLocation("", False, sYear)
@@ -355,9 +358,6 @@ Partial Public Class frmAdmin
             btnPics.Enabled = True
             PictureBox1.ImageLocation = Module1.picLocation("", True, sYear)
         End If
-        ' Saves the choice so it persists to the next run.
-        My.Settings.UsePictures = cbPictures.Checked
-        My.Settings.Save()
 
     End Sub
 

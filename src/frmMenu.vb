@@ -21,6 +21,8 @@ Public Class frmMenu
     ''' </summary>
     Private Sub frmMenu_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Me.Visible = False Then Exit Sub
+        ' Admin may have chosen another database since the menu was last shown.
+        Me.TblEventTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
         Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
         chooseEvent()
         lblSchool.Text = My.Settings.SchoolName
@@ -84,8 +86,14 @@ Public Class frmMenu
     End Function
 
     Private Sub btnNewEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewEvent.Click
+        ' The row being typed is ended first, as Save Events does. Mono's grid adds a second row for
+        ' a new row that is ended, so the grid is drawn again from the list.
+        dgvEvents.EndEdit()
+        Me.bsEvents.EndEdit()
+        Me.bsEvents.ResetBindings(False)
         Me.bsEvents.AddNew()
         Me.bsEvents.Position = Me.bsEvents.Count - 1
+        dgvEvents.CurrentCell = dgvEvents.Rows(Me.bsEvents.Position).Cells(0)
         dgvEvents.Focus()
     End Sub
 

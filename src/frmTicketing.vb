@@ -115,6 +115,7 @@ Public Class frmTicketing
                 loadComboValues()
                 cboBarcode.Text = wAddStuBarcode
                 barcode = cboBarcode.Text
+                wBarcode = barcode
                 btnNoID.Enabled = True
             Else
                 StuFound = False

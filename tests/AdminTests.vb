@@ -82,6 +82,30 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub TickingUsePicturesShowsASampleAtOnce()
+        Dim s As Tickets.My.MySettings = Tickets.My.MySettings.Default
+        Dim saved As Object() = {s.UsePictures, s.FilesPathName, s.Mode}
+        Using TestDb.Fresh()
+            s.Mode = "FULL"
+            s.UsePictures = False
+            s.FilesPathName = StudentsSaveTests.PicturesFolder("100")
+            Using f As New Tickets.frmAdmin
+                f.Show()
+                f.TabControl1.SelectTab(f.TabPage6)
+                ' A click on the box, which ticks it.
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cbPictures, {EventArgs.Empty})
+                Assert.True(s.UsePictures)
+                Assert.EndsWith("100.jpg", f.PictureBox1.ImageLocation)
+                f.btnOkay.PerformClick()
+            End Using
+            Application.OpenForms.OfType(Of Tickets.frmMenu)().Single().Close()
+        End Using
+        IO.Directory.Delete(s.FilesPathName, True)
+        s.UsePictures = saved(0) : s.FilesPathName = saved(1) : s.Mode = saved(2)
+        s.Save()
+    End Sub
+
+    <Fact>
     Public Sub UserLogListsTheNewestLoginFirst()
         Using TestDb.Fresh()
             TestDb.Sql("INSERT INTO tblUserLog (chrLogUser, dtmLogin) VALUES ('ann', ?)", #1/5/2024 9:00:00 AM#)

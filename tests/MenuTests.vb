@@ -50,4 +50,40 @@ Public Class MenuTests
         s.Mode = mode
     End Sub
 
+    <Fact>
+    Public Sub MenuListsAndSavesTheDatabaseChosenInAdmin()
+        Dim mode As String = Tickets.My.MySettings.Default.Mode, admin As Boolean = Tickets.Module1.wChkAdmin
+        Tickets.My.MySettings.Default.Mode = "FULL"
+        Tickets.Module1.wChkAdmin = True
+        Using TestDb.Fresh()
+            TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType) VALUES ('Prom', 'TA')")
+            Using f As New Tickets.frmMenu
+                f.Show()
+                f.Hide()
+                ' Admin's Database button points the setting at another file.
+                Using TestDb.Fresh()
+                    TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType) VALUES ('Library', 'IO')")
+                    f.Show()
+                    Assert.Equal("Library", f.bsEvents.Current("chrEventName"))
+                    ' Two events typed into the grid, each after its own New Event.
+                    For Each name As String In {"Dance", "Fair"}
+                        f.btnNewEvent.PerformClick()
+                        f.dgvEvents.BeginEdit(True)
+                        f.dgvEvents.EditingControl.Text = name
+                    Next
+                    Assert.Equal(3, f.dgvEvents.Rows.Count)
+                    f.btnSaveEvents.PerformClick()
+                    Dim r As Object = TestDb.Sql("SELECT chrEventName FROM tblEvent ORDER BY lngzEventID")
+                    For Each name As String In {"Library", "Dance", "Fair"}
+                        Assert.True(r.Read())
+                        Assert.Equal(name, r(0))
+                    Next
+                    Assert.False(r.Read())
+                End Using
+            End Using
+        End Using
+        Tickets.My.MySettings.Default.Mode = mode
+        Tickets.Module1.wChkAdmin = admin
+    End Sub
+
 End Class

@@ -63,6 +63,40 @@ Public Class TicketingTests
         restore()
     End Sub
 
+    <Fact>
+    Public Sub StudentAddedAtTheCounterIsPrintedWithItsOwnId()
+        Dim restore As Action = Globals()
+        Using TestDb.Fresh()
+            AddEvent("TA", False)
+            AddStudent("1001", "ANN", "LEE")
+            Tickets.putEventIntoMemory(1)
+            Dim printed As New List(Of String)
+            Using m As New Modals(Sub(d)
+                                      If TypeOf d Is Tickets.frmAddStu Then
+                                          Dim add As Tickets.frmAddStu = d
+                                          add.tbFirstName.Text = "Dee"
+                                          add.tbLastName.Text = "Moe"
+                                          add.cboGrade.Text = "9"
+                                          add.btnOkay.PerformClick()
+                                      Else
+                                          ' The ID that the receipt's barcode prints.
+                                          printed.Add(Tickets.Module1.wBarcode)
+                                          Confirm(d)
+                                      End If
+                                  End Sub), f As New Tickets.frmTicketing
+                f.Show()
+                For Each id As String In {"1001", "1005"}
+                    f.cboBarcode.Text = id
+                    PressEnter(f.cboBarcode)
+                    f.btnSel2.PerformClick()
+                Next
+                f.closeBtn = True
+            End Using
+            Assert.Equal({"1001", "1005"}, printed)
+        End Using
+        restore()
+    End Sub
+
     ''' <summary>An event with the prices 10, 12 and 15, dated today.</summary>
     Friend Shared Sub AddEvent(ByVal type As String, ByVal guests As Boolean)
         TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType, dtmEventDate, curFees1, curFees2, curFees3, chrFeel1Label, chrFees2Label, chrFees3Label, chrEventSts, blnSpare2) VALUES ('Dance', ?, ?, 10, 12, 15, 'Asb', 'Student', 'Other', 'ACTIVE', ?)", type, Today, guests)
