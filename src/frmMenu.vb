@@ -3,7 +3,6 @@ Imports System.Data.OleDb
 Public Class frmMenu
 
     Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.TblEventTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
         ' Yes/No fields are never empty, as in Access.
         For Each col As String In New String() {"stsPermissions", "stsAsStuType", "blnSpare1", "blnSpare2"}
             Me.TicketDBDataSet.tblEvent.Columns(col).DefaultValue = False
