@@ -12,7 +12,23 @@ Public Class frmMenu
         Next
         Me.TicketDBDataSet.tblEvent.chrEventStsColumn.DefaultValue = "ACTIVE"
         Me.TicketDBDataSet.tblEvent.chrEventTypeColumn.DefaultValue = "TA"
+        For Each col As DataGridViewColumn In New DataGridViewColumn() {colEventDate, colFees1, colFees2, colFees3}
+            col.CellTemplate = New EmptiedCell
+        Next
     End Sub
+
+    ''' <summary>
+    ''' A date or fee cell. Mono's grid cannot read an emptied cell; as on Windows, it is read as
+    ''' the column's empty value: no date, and 0 for a fee, as a new event's.
+    ''' </summary>
+    Private Class EmptiedCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            If CStr(formattedValue) <> "" Then Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            Return CType(CType(DataGridView.DataSource, BindingSource).List, DataView).Table.Columns(OwningColumn.DataPropertyName).DefaultValue
+        End Function
+    End Class
 
     ''' <summary>
     ''' The events, the school, the licence banner and what an admin may change are set each time
@@ -22,8 +38,7 @@ Public Class frmMenu
         If Me.Visible = False Then Exit Sub
         ' Admin may have chosen another database since the menu was last shown.
         Me.TblEventTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
-        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
-        chooseEvent()
+        refillEvents()
         lblSchool.Text = My.Settings.SchoolName
         Select Case My.Settings.Mode
             Case "DEMO"
@@ -59,6 +74,23 @@ Public Class frmMenu
     End Sub
 
     ''' <summary>
+    ''' Reads the events again. The event chosen before stays chosen while it is on file, else the
+    ''' first one is.
+    ''' </summary>
+    Private Sub refillEvents()
+        Dim chosen As Integer = wEventID
+        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
+        Me.bsEvents.Position = Math.Max(0, Me.bsEvents.Find("lngzEventID", chosen))
+        chooseEvent()
+    End Sub
+
+    ' Mono's grid does not make a row current when its header is clicked, as Windows' does.
+    Private Sub dgvEvents_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dgvEvents.MouseClick
+        Dim hit As DataGridView.HitTestInfo = dgvEvents.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then dgvEvents.CurrentCell = dgvEvents.Rows(hit.RowIndex).Cells(0)
+    End Sub
+
+    ''' <summary>
     ''' Loads the event under the cursor into memory; a new, unsaved row chooses none.
     ''' </summary>
     Private Sub chooseEvent()
@@ -87,7 +119,7 @@ Public Class frmMenu
     Private Sub btnNewEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewEvent.Click
         ' The row being typed is ended first, as Save Events does. Mono's grid adds a second row for
         ' a new row that is ended, so the grid is drawn again from the list.
-        dgvEvents.EndEdit()
+        If dgvEvents.EndEdit() = False Then Exit Sub
         Me.bsEvents.EndEdit()
         Me.bsEvents.ResetBindings(False)
         Me.bsEvents.AddNew()
@@ -97,7 +129,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub btnSaveEvents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEvents.Click
-        dgvEvents.EndEdit()
+        If dgvEvents.EndEdit() = False Then Exit Sub
         Me.bsEvents.EndEdit()
         For Each row As TicketDBDataSet.tblEventRow In Me.TicketDBDataSet.tblEvent.Rows
             If row.RowState = DataRowState.Added Then row.dtmEventCreated = Now
@@ -109,8 +141,7 @@ Public Class frmMenu
             MsgBox("Problem writing to Events table. " & ex.Message)
             Exit Sub
         End Try
-        Me.TblEventTableAdapter.Fill(Me.TicketDBDataSet.tblEvent)
-        chooseEvent()
+        refillEvents()
     End Sub
 
     Private Sub btnTicketing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTicketing.Click

@@ -28,7 +28,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub MenuRereadsItsEventsWhenItComesBack()
+    Public Sub MenuRereadsItsEventsWhenItComesBackAndKeepsTheChosenOne()
         Dim s As Tickets.My.MySettings = Tickets.My.MySettings.Default
         Dim mode As String = s.Mode
         Using TestDb.Fresh()
@@ -38,11 +38,23 @@ Public Class MenuTests
             s.Mode = "FULL"
             Using f As New Tickets.frmMenu
                 f.Show()
+                ' A click on Library's row header (the grey cell at its left) chooses it.
+                Dim header As Drawing.Rectangle = f.dgvEvents.GetCellDisplayRectangle(-1, 2, False)
+                Dim click As New MouseEventArgs(MouseButtons.Left, 1, header.X + 5, header.Y + 5, 0)
+                For Each handler As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                    GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvEvents, {click})
+                Next
+                Assert.Equal("Library", Tickets.Module1.wEventName)
                 f.Hide()
                 TestDb.Sql("DELETE FROM tblEvent WHERE chrEventName = 'Prom'")
-                Tickets.Module1.putEventIntoMemory(3)
                 f.Show()
                 Assert.Equal(2, f.bsEvents.Count)
+                Assert.Equal(1, f.dgvEvents.CurrentRow.Index)
+                Assert.Equal(3, Tickets.Module1.wEventID)
+                ' Once the chosen event is gone, the first one is chosen.
+                f.Hide()
+                TestDb.Sql("DELETE FROM tblEvent WHERE chrEventName = 'Library'")
+                f.Show()
                 Assert.Equal("Dance", f.bsEvents.Current("chrEventName"))
                 Assert.Equal("Dance", Tickets.Module1.wEventName)
             End Using
@@ -80,6 +92,38 @@ Public Class MenuTests
                     Next
                     Assert.False(r.Read())
                 End Using
+            End Using
+        End Using
+        Tickets.My.MySettings.Default.Mode = mode
+        Tickets.Module1.wChkAdmin = admin
+    End Sub
+
+    <Fact>
+    Public Sub EmptiedFeeAndDateCellsAreSavedAsZeroAndNoDateAndTextThatIsNoFeeWaits()
+        Dim mode As String = Tickets.My.MySettings.Default.Mode, admin As Boolean = Tickets.Module1.wChkAdmin
+        Tickets.My.MySettings.Default.Mode = "FULL"
+        Tickets.Module1.wChkAdmin = True
+        Using TestDb.Fresh()
+            TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType, dtmEventDate, curFees1, curFees3) VALUES ('Prom', 'TA', ?, 5, 3)", #12/18/2026#)
+            Using f As New Tickets.frmMenu
+                f.Show()
+                For Each cell As String In {"colFees3", "colEventDate", "colFees1"}
+                    f.dgvEvents.CurrentCell = f.dgvEvents.Rows(0).Cells(cell)
+                    f.dgvEvents.BeginEdit(True)
+                    f.dgvEvents.EditingControl.Text = If(cell = "colFees1", "abc", "")
+                Next
+                ' "abc" is no fee: neither button goes on while it is in the cell.
+                f.btnNewEvent.PerformClick()
+                f.btnSaveEvents.PerformClick()
+                Assert.True(f.dgvEvents.IsCurrentCellInEditMode)
+                Assert.Equal(1, f.dgvEvents.Rows.Count)
+                f.dgvEvents.CancelEdit()
+                f.btnSaveEvents.PerformClick()
+                Dim r As Object = TestDb.Sql("SELECT curFees1, curFees3, dtmEventDate FROM tblEvent")
+                Assert.True(r.Read())
+                Assert.Equal(5D, CDec(r(0)))
+                Assert.Equal(0D, CDec(r(1)))
+                Assert.True(IsDBNull(r(2)))
             End Using
         End Using
         Tickets.My.MySettings.Default.Mode = mode
