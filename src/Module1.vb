@@ -167,13 +167,13 @@ Module Module1
         Dim folder As String = My.Settings.FilesPathName & "Pictures" & year
         If Not Directory.Exists(folder) Then Return ""
         If sample = False And barcode = "" Then Return ""
-        If sample = False And My.Settings.PictureMatch Then
-            Dim named As String = Path.Combine(folder, barcode & ".jpg")
-            Return If(File.Exists(named), named, "")
-        End If
-        Dim found As String() = Directory.GetFiles(folder, If(sample, "*", "*" & barcode & "*") & ".jpg")
-        If found.Length = 0 Then Return ""
-        Return found(0)
+        ' Names are matched whatever their case, as on Windows.
+        For Each found As String In Directory.GetFiles(folder)
+            Dim name As String = LCase(Path.GetFileNameWithoutExtension(found))
+            If LCase(Path.GetExtension(found)) <> ".jpg" Then Continue For
+            If sample Or name = LCase(barcode) Or (name.Contains(LCase(barcode)) And Not My.Settings.PictureMatch) Then Return found
+        Next
+        Return ""
     End Function
 
     ''' <summary>

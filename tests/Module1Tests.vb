@@ -26,6 +26,7 @@ Public Class Module1Tests
         Dim folder As String = root & "Pictures2026"
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "smith_123456.jpg"), "")
+        File.WriteAllText(Path.Combine(folder, "200304.JPG"), "")
         Dim saved() As Object = {Tickets.My.Settings.UsePictures, Tickets.My.Settings.PictureMatch, Tickets.My.Settings.FilesPathName}
         Try
             Tickets.My.Settings.FilesPathName = root
@@ -34,10 +35,13 @@ Public Class Module1Tests
             Tickets.My.Settings.UsePictures = True
             Tickets.My.Settings.PictureMatch = True
             Assert.Equal(Path.Combine(folder, "smith_123456.jpg"), Module1.picLocation("smith_123456", False, "2026"))
+            ' As on Windows, the case of a name does not matter.
+            Assert.Equal(Path.Combine(folder, "200304.JPG"), Module1.picLocation("200304", False, "2026"))
             ' Mono's picture box fails on a file that is not there.
             Assert.Equal("", Module1.picLocation("123456", False, "2026"))
             Tickets.My.Settings.PictureMatch = False
             Assert.Equal(Path.Combine(folder, "smith_123456.jpg"), Module1.picLocation("123456", False, "2026"))
+            Assert.Equal(Path.Combine(folder, "200304.JPG"), Module1.picLocation("0030", False, "2026"))
             Assert.Equal("", Module1.picLocation("999", False, "2026"))
         Finally
             Tickets.My.Settings.UsePictures = saved(0)
