@@ -65,6 +65,41 @@ Public Class StudentsSaveTests
         s.UsePictures = saved(0) : s.PictureMatch = saved(1) : s.FilesPathName = saved(2)
     End Sub
 
+    <Fact>
+    Public Sub MakeInactiveStampsThatStudentAndTheGridAndBoxesShowTheNextOne()
+        Using TestDb.Fresh()
+            Dim before As Date = #12/1/2026 9:00:00 AM#
+            Dim names As String() = {"ADAMS", "BAKER", "FOX", "GARCIA", "HILL"}
+            For i As Integer = 0 To 4
+                TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode, chrFirstName, chrLastName, chrPermission, chrRecStatus, dtmStuCreated, dtmStuUpdated) VALUES (?, ?, 'ANN', ?, 'NO', 'ACTIVE', ?, ?)", Tickets.SchoolYear(), CStr(i + 1), names(i), before, before)
+            Next
+            Using f As New Tickets.frmStudents
+                f.Show()
+                Tickets.My.MyApplication.writeOnChange(f)
+                f.TblStudentDataGridView.CurrentCell = f.TblStudentDataGridView.Rows(2).Cells(0)
+                f.btnStatus.PerformClick()
+                Dim t As Tickets.TicketDBDataSet.tblStudentDataTable = f.TicketDBDataSet.tblStudent
+                Assert.Equal("INACTIVE", t(2).chrRecStatus)
+                Assert.Equal(before, t(4).dtmStuUpdated)
+                ' GARCIA took FOX's place: the grid, the boxes and the next click are all on her.
+                Assert.Equal(2, f.TblStudentDataGridView.CurrentRow.Index)
+                Assert.Equal("GARCIA", f.TblStudentDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn5").Value)
+                Assert.Equal("GARCIA", f.ChrLastNameTextBox.Text)
+                f.btnPermission.PerformClick()
+                Assert.Equal("YES", t(3).chrPermission)
+                Assert.Equal("NO", t(4).chrPermission)
+                ' Make Active empties the inactive list; the active list then shows all five again.
+                f.btnActive.PerformClick()
+                f.btnStatus.PerformClick()
+                Assert.Equal("ACTIVE", t(2).chrRecStatus)
+                f.btnActive.PerformClick()
+                Assert.Equal(5, f.TblStudentDataGridView.Rows.Count)
+                Assert.Equal(f.TblStudentDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn5").Value, f.ChrLastNameTextBox.Text)
+                f.CloseBtn = True
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>A new FilesPathName folder whose Pictures folder for this school year holds a picture named by each ID.</summary>
     Friend Shared Function PicturesFolder(ByVal ParamArray ids() As String) As String
         Dim root As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName()) & IO.Path.DirectorySeparatorChar

@@ -82,7 +82,9 @@ Namespace My
         ''' <summary>
         ''' When a filter leaves fewer rows than the current position, Mono's list manager fails on
         ''' the row past the end, and the grid never hears of the filter; so the position first goes
-        ''' to the last row, as on Windows.
+        ''' to the last row, as on Windows. When the current row leaves the list, Mono's grid makes
+        ''' current the row after it as counted before it left, one row too far; as on Windows, the
+        ''' row that took its place becomes current, and the row passed over is left unchanged.
         ''' </summary>
         Private Shared Sub keepPositionInList(ByVal manager As BindingManagerBase, ByVal source As BindingSource)
             Dim events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(source)
@@ -91,7 +93,12 @@ Namespace My
             Dim keep As ComponentModel.ListChangedEventHandler = Sub(sender, e)
                                                                      If e.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso manager.Position >= source.Count Then position.SetValue(manager, source.Count - 1)
                                                                  End Sub
-            events(key) = [Delegate].Combine(keep, events(key))
+            Dim takeItsPlace As ComponentModel.ListChangedEventHandler = Sub(sender, e)
+                                                                             If e.ListChangedType <> ComponentModel.ListChangedType.ItemDeleted OrElse manager.Position <> e.NewIndex + 1 Then Exit Sub
+                                                                             TryCast(manager.Current, ComponentModel.IEditableObject)?.CancelEdit()
+                                                                             manager.Position = e.NewIndex
+                                                                         End Sub
+            events(key) = [Delegate].Combine(keep, events(key), takeItsPlace)
         End Sub
 
         Private Shared Sub showRowFirst(ByVal manager As BindingManagerBase)
@@ -104,7 +111,11 @@ Namespace My
         End Sub
 
         Private Shared Sub showRow(ByVal sender As Object, ByVal e As EventArgs)
-            For Each b As Binding In CType(sender, BindingManagerBase).Bindings
+            Dim manager As BindingManagerBase = sender
+            ' As on Windows, the row shown is in edit: what the boxes write reaches the list (and its
+            ' filter) only when the form ends the edit.
+            If manager.Position > -1 AndAlso manager.Position < manager.Count AndAlso TypeOf manager.Current Is ComponentModel.IEditableObject Then CType(manager.Current, ComponentModel.IEditableObject).BeginEdit()
+            For Each b As Binding In manager.Bindings
                 b.ReadValue()
             Next
         End Sub
