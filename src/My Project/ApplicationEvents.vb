@@ -114,7 +114,7 @@ Namespace My
             Dim manager As BindingManagerBase = sender
             ' As on Windows, the row shown is in edit: what the boxes write reaches the list (and its
             ' filter) only when the form ends the edit.
-            If manager.Position > -1 AndAlso manager.Position < manager.Count AndAlso TypeOf manager.Current Is ComponentModel.IEditableObject Then CType(manager.Current, ComponentModel.IEditableObject).BeginEdit()
+            If manager.Position > -1 AndAlso manager.Position < manager.Count Then TryCast(manager.Current, ComponentModel.IEditableObject)?.BeginEdit()
             For Each b As Binding In manager.Bindings
                 b.ReadValue()
             Next
