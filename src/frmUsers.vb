@@ -1,6 +1,7 @@
 Public Class frmUsers
 
     Private Sub TblUsersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblUsersBindingNavigatorSaveItem.Click
+        Me.TblUsersDataGridView.EndEdit() ' Mono's Validate does not end the cell still in edit
         Me.Validate()
         Me.TblUsersBindingSource.EndEdit()
         Me.TblUsersTableAdapter.Update(Me.TicketDBDataSet.tblUsers)

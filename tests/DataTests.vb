@@ -51,18 +51,27 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub UsersAdapterSavesANewUserAndAnEdit()
+    Public Sub UsersSaveDataSavesANewUserWithTheCellStillInEditAndAnEdit()
         Using TestDb.Fresh()
-            Dim ta As New Tickets.TicketDBDataSetTableAdapters.tblUsersTableAdapter
-            Dim users As New Tickets.TicketDBDataSet.tblUsersDataTable
-            ta.Fill(users)
-            ' A grid row leaves blnAdmin Null; Yes/No is never Null in the database.
-            users.Rows.Add("bob", "pw", DBNull.Value, "ACTIVE")
-            users.FindBychrUserName("Admin").chrPassword = "secret"
-            ta.Update(users)
-            Dim saved As Tickets.TicketDBDataSet.tblUsersDataTable = ta.GetData()
+            Using f As New Tickets.frmUsers
+                f.Show()
+                Tickets.My.MyApplication.writeOnChange(f)
+                Dim g As DataGridView = f.TblUsersDataGridView
+                g.Rows(0).Cells(1).Value = "secret"
+                f.BindingNavigatorAddNewItem.PerformClick()
+                g.CurrentCell = g.Rows(1).Cells(0)
+                g.CurrentCell.Value = "bob"
+                ' The password is still being typed when Save Data, which takes no focus, is clicked.
+                g.CurrentCell = g.Rows(1).Cells(1)
+                g.BeginEdit(True)
+                g.EditingControl.Text = "pw"
+                f.TblUsersBindingNavigatorSaveItem.PerformClick()
+            End Using
+            Dim saved As Tickets.TicketDBDataSet.tblUsersDataTable = New Tickets.TicketDBDataSetTableAdapters.tblUsersTableAdapter().GetData()
             Assert.Equal(2, saved.Count)
+            ' A grid row leaves blnAdmin Null; Yes/No is never Null in the database.
             Assert.False(saved.FindBychrUserName("bob").blnAdmin)
+            Assert.Equal("pw", saved.FindBychrUserName("bob").chrPassword)
             Assert.Equal("secret", saved.FindBychrUserName("Admin").chrPassword)
         End Using
     End Sub
