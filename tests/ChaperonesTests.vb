@@ -13,9 +13,16 @@ Public Class ChaperonesTests
                                       Dim c As Tickets.frmChaperones = f
                                       ' The program joins each open form to its binding shim (ApplicationEvents.vb).
                                       Tickets.My.MyApplication.writeOnChange(c)
+                                      Dim g As DataGridView = c.TblChaperoneDataGridView
                                       c.btnAdd.PerformClick()
-                                      c.TblChaperoneDataGridView.CurrentCell = c.TblChaperoneDataGridView.Rows(c.bsChaperones.Position).Cells(0)
-                                      c.TblChaperoneDataGridView.CurrentCell.Value = name
+                                      g.CurrentCell = g.Rows(c.bsChaperones.Position).Cells(0)
+                                      g.BeginEdit(True)
+                                      g.EditingControl.Text = name
+                                      ' Add with the name still in edit keeps it and adds one row, current in the grid.
+                                      c.btnAdd.PerformClick()
+                                      Assert.Equal(c.bsChaperones.Count, g.Rows.Count)
+                                      Assert.Equal(c.bsChaperones.Position, g.CurrentCell.RowIndex)
+                                      g.CurrentCell.Value = "MR " & name
                                       c.btnSave.PerformClick()
                                   End Sub)
                 Using menu As New Tickets.frmMenu
@@ -27,7 +34,7 @@ Public Class ChaperonesTests
                 End Using
             End Using
             Dim r As Object = TestDb.Sql("SELECT nbrEventID, chrTeacherName FROM tblChaperone ORDER BY ChaperoneKey")
-            For Each expected As String In {"1 SMITH", "2 JONES"}
+            For Each expected As String In {"1 SMITH", "1 MR SMITH", "2 JONES", "2 MR JONES"}
                 Assert.True(r.Read())
                 Assert.Equal(expected, r(0) & " " & r(1))
             Next
