@@ -88,10 +88,16 @@ Public Class StudentsSaveTests
                 f.btnPermission.PerformClick()
                 Assert.Equal("YES", t(3).chrPermission)
                 Assert.Equal("NO", t(4).chrPermission)
+                ' When the last row leaves, the row before it is current, and the name at the top shows it too.
+                f.TblStudentDataGridView.CurrentCell = f.TblStudentDataGridView.Rows(3).Cells(0)
+                f.btnStatus.PerformClick()
+                Assert.Equal("GARCIA", f.ChrLastNameTextBox.Text)
+                Assert.Equal("GARCIA, ANN", f.txtName.Text)
                 ' Make Active empties the inactive list; the active list then shows all five again.
                 f.btnActive.PerformClick()
                 f.btnStatus.PerformClick()
-                Assert.Equal("ACTIVE", t(2).chrRecStatus)
+                f.btnStatus.PerformClick()
+                Assert.Equal("ACTIVE", t(4).chrRecStatus)
                 f.btnActive.PerformClick()
                 Assert.Equal(5, f.TblStudentDataGridView.Rows.Count)
                 Assert.Equal(f.TblStudentDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn5").Value, f.ChrLastNameTextBox.Text)

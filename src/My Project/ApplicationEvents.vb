@@ -84,19 +84,26 @@ Namespace My
         ''' the row past the end, and the grid never hears of the filter; so the position first goes
         ''' to the last row, as on Windows. When the current row leaves the list, Mono's grid makes
         ''' current the row after it as counted before it left, one row too far; as on Windows, the
-        ''' row that took its place becomes current, and the row passed over is left unchanged.
+        ''' row that took its place becomes current, and the row passed over is left unchanged. When
+        ''' the current last row leaves, the position changes, and as on Windows this is told.
         ''' </summary>
         Private Shared Sub keepPositionInList(ByVal manager As BindingManagerBase, ByVal source As BindingSource)
             Dim events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(source)
             Dim key As Object = GetType(BindingSource).GetField("ListChangedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
             Dim position As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim wasAt As Integer
             Dim keep As ComponentModel.ListChangedEventHandler = Sub(sender, e)
+                                                                     wasAt = manager.Position
                                                                      If e.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso manager.Position >= source.Count Then position.SetValue(manager, source.Count - 1)
                                                                  End Sub
             Dim takeItsPlace As ComponentModel.ListChangedEventHandler = Sub(sender, e)
-                                                                             If e.ListChangedType <> ComponentModel.ListChangedType.ItemDeleted OrElse manager.Position <> e.NewIndex + 1 Then Exit Sub
-                                                                             TryCast(manager.Current, ComponentModel.IEditableObject)?.CancelEdit()
-                                                                             manager.Position = e.NewIndex
+                                                                             If e.ListChangedType <> ComponentModel.ListChangedType.ItemDeleted Then Exit Sub
+                                                                             If manager.Position = e.NewIndex + 1 Then
+                                                                                 TryCast(manager.Current, ComponentModel.IEditableObject)?.CancelEdit()
+                                                                                 manager.Position = e.NewIndex
+                                                                             ElseIf wasAt > 0 AndAlso e.NewIndex = wasAt AndAlso manager.Position = wasAt - 1 Then
+                                                                                 GetType(CurrencyManager).GetMethod("OnPositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(manager, New Object() {EventArgs.Empty})
+                                                                             End If
                                                                          End Sub
             events(key) = [Delegate].Combine(keep, events(key), takeItsPlace)
         End Sub
