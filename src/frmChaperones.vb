@@ -33,12 +33,7 @@ Public Class frmChaperones
     ''' A new chaperone row for the event, made current so it can be typed in.
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' As the menu's New Event, the row being typed is ended and the grid drawn again from the list first.
-        If TblChaperoneDataGridView.EndEdit() = False Then Exit Sub
-        Me.bsChaperones.EndEdit()
-        Me.bsChaperones.ResetBindings(False)
-        Me.bsChaperones.AddNew()
-        Me.bsChaperones.Position = Me.bsChaperones.Count - 1
+        addGridRow(TblChaperoneDataGridView, Me.bsChaperones)
     End Sub
 
     Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click

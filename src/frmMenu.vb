@@ -117,13 +117,7 @@ Public Class frmMenu
     End Function
 
     Private Sub btnNewEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewEvent.Click
-        ' The row being typed is ended first, as Save Events does. Mono's grid adds a second row for
-        ' a new row that is ended, so the grid is drawn again from the list.
-        If dgvEvents.EndEdit() = False Then Exit Sub
-        Me.bsEvents.EndEdit()
-        Me.bsEvents.ResetBindings(False)
-        Me.bsEvents.AddNew()
-        Me.bsEvents.Position = Me.bsEvents.Count - 1
+        If addGridRow(dgvEvents, Me.bsEvents) = False Then Exit Sub
         dgvEvents.CurrentCell = dgvEvents.Rows(Me.bsEvents.Position).Cells(0)
         dgvEvents.Focus()
     End Sub
