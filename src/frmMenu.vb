@@ -84,12 +84,6 @@ Public Class frmMenu
         chooseEvent()
     End Sub
 
-    ' Mono's grid does not make a row current when its header is clicked, as Windows' does.
-    Private Sub dgvEvents_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dgvEvents.MouseClick
-        Dim hit As DataGridView.HitTestInfo = dgvEvents.HitTest(e.X, e.Y)
-        If hit.Type = DataGridViewHitTestType.RowHeader Then dgvEvents.CurrentCell = dgvEvents.Rows(hit.RowIndex).Cells(0)
-    End Sub
-
     ''' <summary>
     ''' Loads the event under the cursor into memory; a new, unsaved row chooses none.
     ''' </summary>

@@ -4,6 +4,7 @@ Public Class frmUsers
         Me.TblUsersDataGridView.EndEdit() ' Mono's Validate does not end the cell still in edit
         Me.Validate()
         Me.TblUsersBindingSource.EndEdit()
+        Me.TblUsersBindingSource.ResetBindings(False) ' Mono's grid shows a second row for a new row that is ended
         Me.TblUsersTableAdapter.Update(Me.TicketDBDataSet.tblUsers)
 
     End Sub

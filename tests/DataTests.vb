@@ -51,24 +51,39 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub UsersSaveDataSavesANewUserWithTheCellStillInEditAndAnEdit()
+    Public Sub UsersDeleteRemovesTheUserHighlightedAndSaveDataSavesANewUserWithTheCellStillInEdit()
         Using TestDb.Fresh()
+            For Each name As String In {"pat", "kim", "lee", "max"}
+                TestDb.Sql("INSERT INTO tblUsers (chrUserName, chrPassword) VALUES (?, 'pw')", name)
+            Next
             Using f As New Tickets.frmUsers
                 f.Show()
                 Tickets.My.MyApplication.writeOnChange(f)
                 Dim g As DataGridView = f.TblUsersDataGridView
+                ' A middle row, the row that took its place, then the last row.
+                g.CurrentCell = g.Rows(1).Cells(0)
+                For Each name As String In {"pat", "kim", "max"}
+                    If name = "max" Then g.CurrentCell = g.Rows(2).Cells(0)
+                    Assert.Equal(name, g.CurrentRow.Cells(0).Value)
+                    f.BindingNavigatorDeleteItem.PerformClick()
+                    Assert.Equal(g.CurrentRow.Index, f.TblUsersBindingSource.Position)
+                    Assert.Equal(g.CurrentRow.Cells(0).Value, f.TblUsersBindingSource.Current("chrUserName"))
+                Next
                 g.Rows(0).Cells(1).Value = "secret"
                 f.BindingNavigatorAddNewItem.PerformClick()
-                g.CurrentCell = g.Rows(1).Cells(0)
+                g.CurrentCell = g.Rows(2).Cells(0)
                 g.CurrentCell.Value = "bob"
                 ' The password is still being typed when Save Data, which takes no focus, is clicked.
-                g.CurrentCell = g.Rows(1).Cells(1)
+                g.CurrentCell = g.Rows(2).Cells(1)
                 g.BeginEdit(True)
                 g.EditingControl.Text = "pw"
                 f.TblUsersBindingNavigatorSaveItem.PerformClick()
+                ' The grid then shows only the table's rows.
+                Assert.Equal(3, g.Rows.Count)
             End Using
             Dim saved As Tickets.TicketDBDataSet.tblUsersDataTable = New Tickets.TicketDBDataSetTableAdapters.tblUsersTableAdapter().GetData()
-            Assert.Equal(2, saved.Count)
+            Assert.Equal(3, saved.Count)
+            Assert.NotNull(saved.FindBychrUserName("lee"))
             ' A grid row leaves blnAdmin Null; Yes/No is never Null in the database.
             Assert.False(saved.FindBychrUserName("bob").blnAdmin)
             Assert.Equal("pw", saved.FindBychrUserName("bob").chrPassword)

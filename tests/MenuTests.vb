@@ -38,6 +38,7 @@ Public Class MenuTests
             s.Mode = "FULL"
             Using f As New Tickets.frmMenu
                 f.Show()
+                Tickets.My.MyApplication.writeOnChange(f)
                 ' A click on Library's row header (the grey cell at its left) chooses it.
                 Dim header As Drawing.Rectangle = f.dgvEvents.GetCellDisplayRectangle(-1, 2, False)
                 Dim click As New MouseEventArgs(MouseButtons.Left, 1, header.X + 5, header.Y + 5, 0)

@@ -26,7 +26,7 @@ Namespace My
         End Sub
 
         Private Shared showing As New HashSet(Of Binding)
-        Private Shared positionKept As New HashSet(Of BindingManagerBase)
+        Private Shared positionKept As New HashSet(Of BindingSource)
 
         ' Friend, so the tests join a form to the shim as the program does.
         Friend Shared Sub writeOnChange(ByVal parent As Control)
@@ -38,11 +38,23 @@ Namespace My
                 b.FormattingEnabled = True
                 If b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
                 If b.BindingManagerBase IsNot Nothing Then showRowFirst(b.BindingManagerBase)
-                If positionKept.Add(b.BindingManagerBase) AndAlso TypeOf b.DataSource Is BindingSource Then keepPositionInList(b.BindingManagerBase, b.DataSource)
+                If TypeOf b.DataSource Is BindingSource Then keepPositionInList(b.DataSource)
             Next
+            Dim grid As DataGridView = TryCast(parent, DataGridView)
+            If grid IsNot Nothing Then
+                AddHandler grid.MouseClick, AddressOf headerMakesRowCurrent
+                If TypeOf grid.DataSource Is BindingSource Then keepPositionInList(grid.DataSource)
+            End If
             For Each c As Control In parent.Controls
                 writeOnChange(c)
             Next
+        End Sub
+
+        ' Mono's grid does not make a row current when its header is clicked, as Windows' does.
+        Private Shared Sub headerMakesRowCurrent(ByVal sender As Object, ByVal e As MouseEventArgs)
+            Dim grid As DataGridView = sender
+            Dim hit As DataGridView.HitTestInfo = grid.HitTest(e.X, e.Y)
+            If hit.Type = DataGridViewHitTestType.RowHeader Then grid.CurrentCell = grid.Rows(hit.RowIndex).Cells(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
         End Sub
 
         ''' <summary>
@@ -87,7 +99,9 @@ Namespace My
         ''' row that took its place becomes current, and the row passed over is left unchanged. When
         ''' the current last row leaves, the position changes, and as on Windows this is told.
         ''' </summary>
-        Private Shared Sub keepPositionInList(ByVal manager As BindingManagerBase, ByVal source As BindingSource)
+        Private Shared Sub keepPositionInList(ByVal source As BindingSource)
+            If Not positionKept.Add(source) Then Exit Sub
+            Dim manager As BindingManagerBase = source.CurrencyManager
             Dim events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(source)
             Dim key As Object = GetType(BindingSource).GetField("ListChangedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
             Dim position As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
