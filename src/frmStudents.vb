@@ -160,6 +160,10 @@ Public Class frmStudents
         ' the caller, so the form is not closed.
         Me.Validate()
         Me.bsStudents.EndEdit()
+        ' Under Mono a row edited in the grid stays in edit when a Find leaves it out; it is ended too.
+        For Each student As DataRow In Me.TicketDBDataSet.tblStudent.Rows
+            student.EndEdit()
+        Next
         Me.daStudent.Update(Me.TicketDBDataSet.tblStudent)
 
     End Sub

@@ -1,23 +1,33 @@
 Public Class StudentsSaveTests
 
     <Fact>
-    Public Sub SaveWritesAnEditedNameAndANewStudent()
+    Public Sub SaveAndExitWritesAGradeTypedBeforeAFindAndANewStudent()
         Using TestDb.Fresh()
             Dim year As String = Tickets.SchoolYear()
-            TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode, chrFirstName, chrLastName, chrRecStatus, dtmStuCreated) VALUES (?, ?, ?, ?, ?, ?)", year, "100", "ANN", "LEE", "ACTIVE", Now)
+            For Each name As String In {"ADAMS", "EVANS"}
+                TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode, chrFirstName, chrLastName, chrGrade, chrRecStatus, dtmStuCreated) VALUES (?, ?, 'ANN', ?, '12', 'ACTIVE', ?)", year, name.Length & name, name, Now)
+            Next
             Using f As New Tickets.frmStudents
                 f.Show()
-                Dim t As Tickets.TicketDBDataSet.tblStudentDataTable = f.TicketDBDataSet.tblStudent
-                t(0).chrFirstName = "ANNE"
-                t.AddtblStudentRow(year, "200", "BOB", "RAY", "STUDENT", "9", "NO", "", Now, Now, "ACTIVE", Nothing)
-                f.daStudent.Update(t)
-                f.CloseBtn = True
+                Tickets.My.MyApplication.writeOnChange(f)
+                ' 12 overtyped with 9 in the last row's grade and Enter, then a Find that leaves that row out.
+                Dim g As DataGridView = f.TblStudentDataGridView
+                g.CurrentCell = g.Rows(1).Cells("chrGrade")
+                g.BeginEdit(True)
+                g.EditingControl.Text = "9"
+                g.EndEdit()
+                f.cboFilter.Text = "Last Name"
+                f.tbFindVal.Text = "ADAMS"
+                TicketingTests.PressEnter(f.tbFindVal)
+                f.TicketDBDataSet.tblStudent.AddtblStudentRow(year, "200", "BOB", "RAY", "STUDENT", "10", "NO", "", Now, Now, "ACTIVE", Nothing)
+                f.btnSave.PerformClick()
             End Using
-            Dim r As Object = TestDb.Sql("SELECT chrFirstName FROM tblStudent ORDER BY nbrBarcode")
-            Assert.True(r.Read())
-            Assert.Equal("ANNE", r(0))
-            Assert.True(r.Read())
-            Assert.Equal("BOB", r(0))
+            Application.OpenForms.OfType(Of Tickets.frmMenu)().Single().Close()
+            Dim r As Object = TestDb.Sql("SELECT chrLastName, chrGrade FROM tblStudent ORDER BY chrLastName")
+            For Each student As String In {"ADAMS 12", "EVANS 9", "RAY 10"}
+                Assert.True(r.Read())
+                Assert.Equal(student, r(0) & " " & r(1))
+            Next
         End Using
     End Sub
 
@@ -93,9 +103,12 @@ Public Class StudentsSaveTests
                 f.btnStatus.PerformClick()
                 Assert.Equal("GARCIA", f.ChrLastNameTextBox.Text)
                 Assert.Equal("GARCIA, ANN", f.txtName.Text)
-                ' Make Active empties the inactive list; the active list then shows all five again.
+                ' Make Active on the first of two: HILL takes FOX's place without the position moving. It then empties
+                ' the inactive list; the active list then shows all five again.
                 f.btnActive.PerformClick()
+                f.TblStudentDataGridView.CurrentCell = f.TblStudentDataGridView.Rows(0).Cells(0)
                 f.btnStatus.PerformClick()
+                Assert.Equal("HILL, ANN", f.txtName.Text)
                 f.btnStatus.PerformClick()
                 Assert.Equal("ACTIVE", t(4).chrRecStatus)
                 f.btnActive.PerformClick()

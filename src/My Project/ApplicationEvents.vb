@@ -97,7 +97,8 @@ Namespace My
         ''' to the last row, as on Windows. When the current row leaves the list, Mono's grid makes
         ''' current the row after it as counted before it left, one row too far; as on Windows, the
         ''' row that took its place becomes current, and the row passed over is left unchanged. When
-        ''' the current last row leaves, the position changes, and as on Windows this is told.
+        ''' another row takes the current row's place, or the current last row leaves, Mono does not
+        ''' tell that the position changed; as on Windows, it is told.
         ''' </summary>
         Private Shared Sub keepPositionInList(ByVal source As BindingSource)
             If Not positionKept.Add(source) Then Exit Sub
@@ -115,7 +116,7 @@ Namespace My
                                                                              If manager.Position = e.NewIndex + 1 Then
                                                                                  TryCast(manager.Current, ComponentModel.IEditableObject)?.CancelEdit()
                                                                                  manager.Position = e.NewIndex
-                                                                             ElseIf wasAt > 0 AndAlso e.NewIndex = wasAt AndAlso manager.Position = wasAt - 1 Then
+                                                                             ElseIf e.NewIndex = wasAt AndAlso (manager.Position = wasAt OrElse (wasAt > 0 AndAlso manager.Position = wasAt - 1)) Then
                                                                                  GetType(CurrencyManager).GetMethod("OnPositionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(manager, New Object() {EventArgs.Empty})
                                                                              End If
                                                                          End Sub
