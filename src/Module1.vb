@@ -177,14 +177,23 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Adds a row at the end of a grid's list and makes it current. The cell and row being typed
-    ''' are ended first; Mono's grid adds a second row for a new row that is ended, so the grid is
-    ''' drawn again from the list. False, with nothing added, when the cell holds no value.
+    ''' Ends the cell and row being typed in a grid; Mono's grid adds a second row for a new row
+    ''' that is ended, so the grid is drawn again from the list. False, with nothing ended, when
+    ''' the cell holds no value.
     ''' </summary>
-    Public Function addGridRow(ByVal grid As DataGridView, ByVal list As BindingSource) As Boolean
+    Public Function endGridEdit(ByVal grid As DataGridView, ByVal list As BindingSource) As Boolean
         If grid.EndEdit() = False Then Return False
         list.EndEdit()
         list.ResetBindings(False)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Adds a row at the end of a grid's list and makes it current, once the row being typed is
+    ''' ended. False, with nothing added, when the cell holds no value.
+    ''' </summary>
+    Public Function addGridRow(ByVal grid As DataGridView, ByVal list As BindingSource) As Boolean
+        If endGridEdit(grid, list) = False Then Return False
         list.AddNew()
         list.Position = list.Count - 1
         Return True

@@ -1,10 +1,9 @@
 Public Class frmUsers
 
     Private Sub TblUsersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblUsersBindingNavigatorSaveItem.Click
-        Me.TblUsersDataGridView.EndEdit() ' Mono's Validate does not end the cell still in edit
         Me.Validate()
-        Me.TblUsersBindingSource.EndEdit()
-        Me.TblUsersBindingSource.ResetBindings(False) ' Mono's grid shows a second row for a new row that is ended
+        ' Mono's Validate does not end the cell still in edit.
+        endGridEdit(Me.TblUsersDataGridView, Me.TblUsersBindingSource)
         Me.TblUsersTableAdapter.Update(Me.TicketDBDataSet.tblUsers)
 
     End Sub
