@@ -70,7 +70,9 @@ Public Class DataTests
                     Assert.Equal(g.CurrentRow.Cells(0).Value, f.TblUsersBindingSource.Current("chrUserName"))
                 Next
                 g.Rows(0).Cells(1).Value = "secret"
+                ' The new row is current at once, so what is typed goes into it.
                 f.BindingNavigatorAddNewItem.PerformClick()
+                Assert.Equal(2, g.CurrentRow.Index)
                 g.CurrentCell = g.Rows(2).Cells(0)
                 g.CurrentCell.Value = "bob"
                 ' The password is still being typed when Save Data, which takes no focus, is clicked.

@@ -98,7 +98,8 @@ Namespace My
         ''' current the row after it as counted before it left, one row too far; as on Windows, the
         ''' row that took its place becomes current, and the row passed over is left unchanged. When
         ''' another row takes the current row's place, or the current last row leaves, Mono does not
-        ''' tell that the position changed; as on Windows, it is told.
+        ''' tell that the position changed; as on Windows, it is told. A row added by AddNew is made
+        ''' current, as on Windows; Mono leaves the position where it was.
         ''' </summary>
         Private Shared Sub keepPositionInList(ByVal source As BindingSource)
             If Not positionKept.Add(source) Then Exit Sub
@@ -112,6 +113,7 @@ Namespace My
                                                                      If e.ListChangedType = ComponentModel.ListChangedType.Reset AndAlso manager.Position >= source.Count Then position.SetValue(manager, source.Count - 1)
                                                                  End Sub
             Dim takeItsPlace As ComponentModel.ListChangedEventHandler = Sub(sender, e)
+                                                                             If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso TryCast(source(e.NewIndex), DataRowView)?.IsNew Then manager.Position = e.NewIndex
                                                                              If e.ListChangedType <> ComponentModel.ListChangedType.ItemDeleted Then Exit Sub
                                                                              If manager.Position = e.NewIndex + 1 Then
                                                                                  TryCast(manager.Current, ComponentModel.IEditableObject)?.CancelEdit()
