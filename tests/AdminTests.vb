@@ -136,10 +136,13 @@ Public Class AdminTests
                                       CType(d, Tickets.dlgDataMan).OK_Button.PerformClick()
                                   End Sub), f As New Tickets.frmAdmin
                 f.Show()
+                Tickets.My.MyApplication.writeOnChange(f)
                 f.TabControl1.SelectTab(f.TabPage1)
                 f.rb3.Checked = True
                 f.btnDelete.PerformClick()
                 Assert.Equal("Updates successful", m.Last)
+                ' Both event lists, filled again, highlight the event the next Delete acts on.
+                Assert.True(f.dgTblEvent.Rows(f.bsTblEvent.Position).Selected And f.dgTblEvents2.Rows(f.bsTblEvent.Position).Selected)
                 Dim r As Object = TestDb.Sql("SELECT chrCheckedIn, dteCheckInTime FROM tblTransaction WHERE nbrEventID = 1")
                 Assert.True(r.Read())
                 Assert.Equal({False, True}, {r(0), IsDBNull(r(1))})

@@ -39,6 +39,8 @@ Public Class MenuTests
             Using f As New Tickets.frmMenu
                 f.Show()
                 Tickets.My.MyApplication.writeOnChange(f)
+                ' The first event, chosen when the menu is shown, is highlighted.
+                Assert.Equal(0, f.dgvEvents.CurrentRow.Index)
                 ' A click on Library's row header (the grey cell at its left) chooses it.
                 Dim header As Drawing.Rectangle = f.dgvEvents.GetCellDisplayRectangle(-1, 2, False)
                 Dim click As New MouseEventArgs(MouseButtons.Left, 1, header.X + 5, header.Y + 5, 0)
@@ -58,6 +60,7 @@ Public Class MenuTests
                 f.Show()
                 Assert.Equal("Dance", f.bsEvents.Current("chrEventName"))
                 Assert.Equal("Dance", Tickets.Module1.wEventName)
+                Assert.Equal(0, f.dgvEvents.CurrentRow.Index)
             End Using
         End Using
         s.Mode = mode

@@ -43,7 +43,10 @@ Namespace My
             Dim grid As DataGridView = TryCast(parent, DataGridView)
             If grid IsNot Nothing Then
                 AddHandler grid.MouseClick, AddressOf headerMakesRowCurrent
-                If TypeOf grid.DataSource Is BindingSource Then keepPositionInList(grid.DataSource)
+                If TypeOf grid.DataSource Is BindingSource Then
+                    keepPositionInList(grid.DataSource)
+                    showCurrentRow(grid, grid.DataSource)
+                End If
             End If
             For Each c As Control In parent.Controls
                 writeOnChange(c)
@@ -54,7 +57,21 @@ Namespace My
         Private Shared Sub headerMakesRowCurrent(ByVal sender As Object, ByVal e As MouseEventArgs)
             Dim grid As DataGridView = sender
             Dim hit As DataGridView.HitTestInfo = grid.HitTest(e.X, e.Y)
-            If hit.Type = DataGridViewHitTestType.RowHeader Then grid.CurrentCell = grid.Rows(hit.RowIndex).Cells(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
+            If hit.Type = DataGridViewHitTestType.RowHeader Then makeRowCurrent(grid, hit.RowIndex)
+        End Sub
+
+        ' A list filled again makes its first row current before Mono's grid holds it, so the grid
+        ' shows no current row; as on Windows, it shows the list's, also when the shim joins it.
+        Private Shared Sub showCurrentRow(ByVal grid As DataGridView, ByVal list As BindingSource)
+            Dim show As ComponentModel.ListChangedEventHandler = Sub(sender, e)
+                                                                     If grid.CurrentCell Is Nothing AndAlso list.Position > -1 AndAlso list.Position < grid.Rows.Count Then makeRowCurrent(grid, list.Position)
+                                                                 End Sub
+            AddHandler list.ListChanged, show
+            show(list, Nothing)
+        End Sub
+
+        Private Shared Sub makeRowCurrent(ByVal grid As DataGridView, ByVal index As Integer)
+            grid.CurrentCell = grid.Rows(index).Cells(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
         End Sub
 
         ''' <summary>
