@@ -189,13 +189,12 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Adds a row at the end of a grid's list and makes it current, once the row being typed is
-    ''' ended. False, with nothing added, when the cell holds no value.
+    ''' Adds a row at the end of a grid's list, once the row being typed is ended; AddNew makes it
+    ''' current. False, with nothing added, when the cell holds no value.
     ''' </summary>
     Public Function addGridRow(ByVal grid As DataGridView, ByVal list As BindingSource) As Boolean
         If endGridEdit(grid, list) = False Then Return False
         list.AddNew()
-        list.Position = list.Count - 1
         Return True
     End Function
 

@@ -75,6 +75,7 @@ Public Class MenuTests
             TestDb.Sql("INSERT INTO tblEvent (chrEventName, chrEventType) VALUES ('Prom', 'TA')")
             Using f As New Tickets.frmMenu
                 f.Show()
+                Tickets.My.MyApplication.writeOnChange(f)
                 f.Hide()
                 ' Admin's Database button points the setting at another file.
                 Using TestDb.Fresh()
