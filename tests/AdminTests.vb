@@ -158,9 +158,19 @@ Public Class AdminTests
                 Assert.Contains(", 100, LEE, ", IO.File.ReadAllText(IO.Directory.GetFiles(deletions, "DeletedTX_Event2_*.txt").Single()))
                 Assert.Contains("EventName:   Prom", IO.File.ReadAllText(IO.Directory.GetFiles(deletions, "Deleted_Event2_*.txt").Single()))
                 Assert.Equal(1, f.bsTblEvent.Count)
+                ' Once the last event is gone, no event is chosen for a Delete or, on the Pre-load tab seen before, an upload.
+                f.TabControl1.SelectTab(f.TabPage7)
+                f.TabControl1.SelectTab(f.TabPage1)
+                f.btnDelete.PerformClick()
+                Assert.Equal(0, f.bsTblEvent.Count)
+                f.btnDelete.PerformClick()
+                Assert.Equal("Please select an event", m.Last)
+                f.TabControl1.SelectTab(f.TabPage7)
+                f.btnGetStu.PerformClick()
+                Assert.Equal("No event selected", m.Last)
             End Using
             Assert.False(TestDb.Sql("SELECT * FROM tblTransaction").Read())
-            Assert.True(TestDb.Sql("SELECT * FROM tblEvent WHERE lngzEventID = 1").Read())
+            Assert.False(TestDb.Sql("SELECT * FROM tblEvent").Read())
         End Using
         s.FilesPathName = filesPath
     End Sub

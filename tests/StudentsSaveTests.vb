@@ -62,6 +62,10 @@ Public Class StudentsSaveTests
                 TicketingTests.PressEnter(f.tbFindVal)
                 Assert.Equal(1, f.TblStudentDataGridView.Rows.Count)
                 Assert.EndsWith("100.jpg", f.PictureBox1.ImageLocation)
+                ' A Find that finds no one shows no student.
+                f.tbFindVal.Text = "NOBODY"
+                TicketingTests.PressEnter(f.tbFindVal)
+                Assert.Equal({"", ""}, {f.NbrBarcodeTextBox.Text, f.PictureBox1.ImageLocation})
                 f.cboFilter.Text = "Show all"
                 Assert.Equal(3, f.TblStudentDataGridView.Rows.Count)
                 For Each student As Tickets.TicketDBDataSet.tblStudentRow In f.TicketDBDataSet.tblStudent

@@ -157,7 +157,12 @@ Namespace My
             ' filter) only when the form ends the edit.
             If manager.Position > -1 AndAlso manager.Position < manager.Count Then TryCast(manager.Current, ComponentModel.IEditableObject)?.BeginEdit()
             For Each b As Binding In manager.Bindings
-                b.ReadValue()
+                If manager.Count > 0 Then
+                    b.ReadValue()
+                Else
+                    ' As on Windows, a list with no rows shows nothing in its boxes; Mono leaves them as they were.
+                    ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName).SetValue(b.Control, Nothing)
+                End If
             Next
         End Sub
     End Class
