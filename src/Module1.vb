@@ -190,13 +190,15 @@ Module Module1
 
     ''' <summary>
     ''' Adds a row at the end of a grid's list, once the row being typed is ended; AddNew makes it
-    ''' current. False, with nothing added, when the cell holds no value.
+    ''' current, and what is typed next goes into its first cell. Nothing is added when the cell
+    ''' holds no value.
     ''' </summary>
-    Public Function addGridRow(ByVal grid As DataGridView, ByVal list As BindingSource) As Boolean
-        If endGridEdit(grid, list) = False Then Return False
+    Public Sub addGridRow(ByVal grid As DataGridView, ByVal list As BindingSource)
+        If endGridEdit(grid, list) = False Then Exit Sub
         list.AddNew()
-        Return True
-    End Function
+        grid.CurrentCell = grid.Rows(list.Position).Cells(0)
+        grid.Focus()
+    End Sub
 
     ''' <summary>
     ''' Loads the tblEvent row into the event globals. False, with the globals untouched, when the

@@ -111,9 +111,7 @@ Public Class frmMenu
     End Function
 
     Private Sub btnNewEvent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewEvent.Click
-        If addGridRow(dgvEvents, Me.bsEvents) = False Then Exit Sub
-        dgvEvents.CurrentCell = dgvEvents.Rows(Me.bsEvents.Position).Cells(0)
-        dgvEvents.Focus()
+        addGridRow(dgvEvents, Me.bsEvents)
     End Sub
 
     Private Sub btnSaveEvents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEvents.Click

@@ -14,8 +14,11 @@ Public Class ChaperonesTests
                                       ' The program joins each open form to its binding shim (ApplicationEvents.vb).
                                       Tickets.My.MyApplication.writeOnChange(c)
                                       Dim g As DataGridView = c.TblChaperoneDataGridView
+                                      c.btnAdd.Select() ' as a click on it does
                                       c.btnAdd.PerformClick()
-                                      g.CurrentCell = g.Rows(c.bsChaperones.Position).Cells(0)
+                                      ' What is typed at once goes into the new row's Teacher Name.
+                                      Assert.True(g.Focused)
+                                      Assert.Equal({c.bsChaperones.Position, 0}, {g.CurrentCell.RowIndex, g.CurrentCell.ColumnIndex})
                                       g.BeginEdit(True)
                                       g.EditingControl.Text = name
                                       ' Add with the name still in edit keeps it and adds one row, current in the grid.
