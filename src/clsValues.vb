@@ -63,9 +63,10 @@ Public Class clsValues
     End Sub
 
     Public Sub readValue()
-        ' found is cleared first, but returnCode is set only when a row matches. Without a match,
+        ' found and returnCode are cleared first; returnCode is set to 1 only when a row matches. Without a match,
         ' data and desc keep their prior values.
         found = False
+        mReturn = 0
         Dim Conn As Object
         Dim strConn As String = My.Settings.TicketDBConnectionString1
         Dim oleDBCommand As OleDbCommand
@@ -74,6 +75,7 @@ Public Class clsValues
         strCommand = "SELECT * from tblValues " +
                      "WHERE ValueKey= ?"
         Conn = New OleDbConnection(strConn)
+        Try
         Conn.open()
         oleDBCommand = Conn.CreateCommand()
         oleDBCommand.CommandText = strCommand
@@ -87,7 +89,9 @@ Public Class clsValues
             mReturn = 1
         Loop
         oleDBReader.Close()
-        Conn.close()
+        Finally
+            Conn.close()
+        End Try
     End Sub
 
     Public Sub deleteValue()
@@ -100,6 +104,7 @@ Public Class clsValues
         Dim strConn As String = My.Settings.TicketDBConnectionString1
 
         Conn = New OleDbConnection(strConn)
+        Try
         Conn.open()
 
         sqlString = "DELETE FROM tblValues WHERE (ValueKey = ?)"
@@ -107,7 +112,9 @@ Public Class clsValues
         oleDBCommand.Parameters.Add(New OleDbParameter("@ValueKey", If(mValueKey, "")))
         oleDBCommand.ExecuteNonQuery()
         oleDBCommand.CommandText = sqlString
-        Conn.close()
+        Finally
+            Conn.close()
+        End Try
         mReturn = 1
     End Sub
     Public Sub alterDataField()
