@@ -31,7 +31,8 @@ Public Class dlgDataMan
         Dim Sql_command As OleDb.OleDbCommand = objConn.CreateCommand()
 
         Sql_command.CommandText = ODBC_SQL
-        Dim Sql_Reader As OleDb.OleDbDataReader
+        Dim Sql_Reader As OleDb.OleDbDataReader = Nothing
+        Try
         Sql_Reader = Sql_command.ExecuteReader()
 
 
@@ -42,8 +43,10 @@ Public Class dlgDataMan
             End If
         End While
 
-        Sql_Reader.Close()
-        objConn.close()
+        Finally
+            If Sql_Reader IsNot Nothing Then Sql_Reader.Close()
+            objConn.close()
+        End Try
 
         If found = True Then
             Exit Sub
