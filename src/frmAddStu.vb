@@ -37,7 +37,7 @@ Public Class frmAddStu
         If wStudent.returnCode = 0 Then
             With wStudent
                 .SchoolYear = Me.ChrSchoolYearComboBox.Text
-                .Barcode = Me.tbBarcode.Text
+                .Barcode = Trim(Me.tbBarcode.Text)
                 .FirstName = Me.tbFirstName.Text
                 .LastName = Me.tbLastName.Text
                 .StudentType = Me.ChrStudentTypeComboBox.Text
@@ -113,6 +113,7 @@ Public Class frmAddStu
             ValOkay = False
             MsgBox("StudentType required")
             Me.ChrStudentTypeComboBox.Focus()
+            Exit Sub
         End If
         Me.ChrPermissionComboBox.Text = UCase(ChrPermissionComboBox.Text)
         If Me.ChrPermissionComboBox.Text = "" Then
