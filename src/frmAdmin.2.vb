@@ -242,6 +242,7 @@ Partial Public Class frmAdmin
 
 ErrHand:
         MsgBox("Upload unexpectedly failed. Possible corrupt data.")
+        Conn.close()
     End Sub
     ''' <summary>
     ''' Each combo decides which field its textbox feeds. If two combos name the same field, the
@@ -469,6 +470,7 @@ ErrHand:
         duplicates = 0
         ' This stops at the first line with at least three fields, so the mapping preview shows
         ' real data. Shorter lines are skipped.
+        Try
         Do
             If FirstTime = True And CheckBox1.Checked = True Then '   when checkbox checked, skip loading headers
 
@@ -476,6 +478,7 @@ ErrHand:
                 barcodes = sr.ReadLine 'reading from stream of characters(file)
             Else
                 barcodes = sr.ReadLine 'reading from stream of characters(file)
+                If barcodes Is Nothing Then Exit Do
                 Dim words As String()
                 words = barcodes.Split(separators)
                 Try
@@ -495,8 +498,9 @@ ErrHand:
                 Exit Do
             End If
         Loop
-
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
 
     End Sub
     Private Sub SaveMonths()

@@ -10,6 +10,12 @@ Public Class AdminTests
                 f.Show()
                 f.TabControl1.SelectTab(f.TabPage4)
                 f.CheckBox1.Checked = True
+                ' A file that holds the header alone shows no student; the next file is read.
+                Dim header As String = IO.Path.Combine(IO.Path.GetDirectoryName(db.Path), "header.csv")
+                IO.File.WriteAllLines(header, {"Last,First,ID,Grade"})
+                m.Files.Enqueue(header)
+                f.btnExplorer.PerformClick()
+                Assert.Equal("", f.tb0.Text)
                 m.Files.Enqueue(file)
                 f.btnExplorer.PerformClick()
                 Assert.Equal("Lee", f.tb0.Text)
