@@ -213,14 +213,14 @@ Partial Public Class frmAdmin
         ' Relies on My.Settings.FilesPathName ending with a path separator, since names are joined
         ' by plain concatenation.
         Dim path As String = My.Settings.FilesPathName & "Deletions\"
-        ' The current culture's short date must contain two "/" characters; otherwise IndexOf
-        ' returns -1 and Remove throws. With month/day/year, both slashes are dropped and only
+        ' Up to two "/" characters in the current culture's short date are removed; other
+        ' separators stay. With month/day/year, both slashes are dropped and only
         ' digits remain.
         Dim filedate As String = Now.ToString("d")
         Dim index As Integer = filedate.IndexOf("/")
-        filedate = filedate.Remove(index, 1)
+        If index >= 0 Then filedate = filedate.Remove(index, 1)
         index = filedate.IndexOf("/")
-        filedate = filedate.Remove(index, 1)
+        If index >= 0 Then filedate = filedate.Remove(index, 1)
         path = path & "DeletedTX_Event" & CStr(EvID) & "_" & filedate & ".txt"
         ' FileMode.Create overwrites a same-day dump for the same event, so a second run that day
         ' keeps only the latest rows.
@@ -286,9 +286,9 @@ Partial Public Class frmAdmin
         Dim path As String = My.Settings.FilesPathName & "Deletions\"
         Dim filedate As String = Now.ToString("d")
         Dim index As Integer = filedate.IndexOf("/")
-        filedate = filedate.Remove(index, 1)
+        If index >= 0 Then filedate = filedate.Remove(index, 1)
         index = filedate.IndexOf("/")
-        filedate = filedate.Remove(index, 1)
+        If index >= 0 Then filedate = filedate.Remove(index, 1)
         path = path & "Deleted_Event" & CStr(EvID) & "_" & filedate & ".txt"
         fs = New FileStream(path, FileMode.Create, FileAccess.Write)
         Dim sw As StreamWriter = New StreamWriter(fs)
@@ -399,7 +399,7 @@ Partial Public Class frmAdmin
         Dim schYear As String = SchoolYear()
         Dim isY As String = "Pictures" & schYear
         Dim cSY As String = My.Settings.FilesPathName & isY
-        Me.tbPicLocation.Text = cSY
+        Me.Invoke(New Action(Of String)(AddressOf setPicLocation), cSY)
         ' The setting points at the new folder before the copy runs, so it is updated even if the
         ' copy fails.
         My.Settings.PictureFolder = cSY
@@ -413,6 +413,10 @@ Partial Public Class frmAdmin
             bkWrkerSuccess = False
         End Try
 
+    End Sub
+
+    Private Sub setPicLocation(ByVal loc As String)
+        Me.tbPicLocation.Text = loc
     End Sub
 
     Private Sub bkWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bkWorker.RunWorkerCompleted
