@@ -27,8 +27,8 @@ Partial Public Class frmAdmin
 
             Else
                 sLine = sReader.ReadLine()
-                sVals = sLine.Split(strValues)
                 Try
+                    sVals = sLine.Split(strValues)
                     tbStuId.Text = sVals(0)
                 Catch ex As Exception
                     wAppMessage = "DATA PROBLEM"
@@ -109,6 +109,8 @@ Partial Public Class frmAdmin
 ' Any failure in the lookup, insert or ticket step lands here. Steps already finished are not
 ' undone.
 errHandler:
+        If rows1 IsNot Nothing Then rows1.Close()
+        If sConn IsNot Nothing Then sConn.close()
         MsgBox("Upload unexpectedly failed. Possible corrupt data.")
     End Sub
 
@@ -154,6 +156,7 @@ errHandler:
         While rows.Read
             itemFound = True
         End While
+        rows.Close()
 
         If itemFound Then
             'Let's not add it to transaction. Dupe is not a problem
@@ -444,8 +447,8 @@ errHandler:
             If FirstTime Then
                 FirstTime = False
                 sLine = sReader.ReadLine()
-                sVals = sLine.Split(strValues)
                 Try
+                    sVals = sLine.Split(strValues)
                     tbUpdCol1.text = sVals(0)
                 Catch ex As Exception
                     wAppMessage = "DATA PROBLEM"
@@ -485,13 +488,13 @@ errHandler:
 
         Dim path As String = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)).FullName
 
-        ' The short date must contain two slashes. A culture without them makes IndexOf return -1
-        ' and Remove throw. A M/d/yyyy date loses both slashes.
+        ' Up to two slashes of the short date are removed; other separators stay. A M/d/yyyy
+        ' date loses both slashes.
         tDate = Now.ToString("d")
         slashPosition = tDate.IndexOf("/")
-        tDate = tDate.Remove(slashPosition, 1)
+        If slashPosition >= 0 Then tDate = tDate.Remove(slashPosition, 1)
         slashPosition = tDate.IndexOf("/")
-        tDate = tDate.Remove(slashPosition, 1)
+        If slashPosition >= 0 Then tDate = tDate.Remove(slashPosition, 1)
         path = path & "\Missing Student IDs_" & tDate & ".txt"
 
         Dim fStream As New System.IO.FileStream(path, System.IO.FileMode.Append, System.IO.FileAccess.Write)
