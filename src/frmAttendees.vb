@@ -86,6 +86,7 @@ Public Class frmAttendees
             End If
             '16 oct 2010
         Catch ex As Exception
+            MsgBox("Loading attendees failed: " & ex.Message)
         End Try
     End Sub
     Private Sub frmAttendees_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -157,6 +158,10 @@ Public Class frmAttendees
         Else
             QryAttendeesDataGridView.Refresh()
             wStudentKey = NbrStudentKeyTextBox.Text
+            If LngzTicketIdTextBox.Text = "" Then
+                MsgBox("No students to select")
+                Exit Sub
+            End If
             Dim bolSold As Boolean = False
             Dim connString As String = My.Settings.TicketDBConnectionString1
             Dim cnString As New OleDb.OleDbConnection(connString)
@@ -243,6 +248,9 @@ Public Class frmAttendees
         cmd.Parameters.AddWithValue("?", test)
         cmd.Parameters.AddWithValue("?", wEventYear)
         Dim hstReader As OleDb.OleDbDataReader = cmd.ExecuteReader()
+        Me.Label4.Visible = False
+        Me.txtGuestOf.Visible = False
+        Me.txtGuestOf.Text = ""
         While hstReader.Read()
             If IsDBNull(hstReader.Item("chrSpare")) Then
                 Me.Label4.Visible = False
@@ -270,6 +278,10 @@ Public Class frmAttendees
     Private Sub btnReprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReprint.Click
         ' Tells frmConfirmSale to reprint rather than sell. ShowDialog blocks, so the flag is
         ' cleared only after the dialog closes.
+        If LngzTicketIdTextBox.Text = "" Then
+            MsgBox("No students to select")
+            Exit Sub
+        End If
         printReceipt = True
         wReprintTicket = CLng(LngzTicketIdTextBox.Text)
         wStuType = ChrFeesLevelTextBox.Text

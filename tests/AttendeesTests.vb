@@ -38,7 +38,13 @@ Public Class AttendeesTests
                     refund.cboRefund.SelectedIndex = 1
                     refund.btnOkay.PerformClick()
                 Next
-                Assert.Equal({"Invalid password"}, m.Messages)
+                ' With no one on the list, Reprint says so.
+                Tickets.Module1.wEventID = 2
+                Dim empty As New Tickets.frmAttendees
+                empty.Show()
+                Tickets.My.MyApplication.writeOnChange(empty)
+                empty.btnReprint.PerformClick()
+                Assert.Equal({"Invalid password", "No students to select"}, m.Messages)
             End Using
             For Each list As Tickets.frmAttendees In Application.OpenForms.OfType(Of Tickets.frmAttendees)().ToList()
                 list.closeBtn = True
