@@ -357,7 +357,8 @@ Partial Class frmCheckIn
         'OleDbSelectCommand1
         '
         Me.OleDbSelectCommand1.CommandText = "SELECT     nbrBarcode, nbrEventID, chrRefundCode, chrCheckedIn, chrLastName, " & _
-            "chrFirstName, chrPaymentStatus, curRefundAmount, curAmountPaid" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM         qryAttendees" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE     (nbrEventID = '?')"
+            "chrFirstName, chrPaymentStatus, curRefundAmount, curAmountPaid" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM         qryAttendees" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE     (nbrEventID = ?)"
+        Me.OleDbSelectCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("nbrEventID", System.Data.OleDb.OleDbType.Integer, 0, "nbrEventID")})
         '
         'daAttendees
         '
