@@ -137,6 +137,8 @@ Public Class frmCheckIn
                             If wAddStuReturn = "Cancel" Then
                                 Exit Do
                             Else
+                                dr.Close()
+                                objCn.close()
                                 LoadComboBox()
                             End If
                         Else
@@ -281,12 +283,14 @@ Public Class frmCheckIn
                     End If
 
                 Case Else
+                    DspMsg("Err", msg2)  'play sound
+                    Exit Sub
 
             End Select
         End If
 
-        ' Also reached after CreateAdmission in the no-transaction branch, and when StuType
-        ' matches no case, so the matching row is updated as checked in.
+        ' Also reached after CreateAdmission in the no-transaction branch, so the matching row
+        ' is updated as checked in.
         UpdateTransaction()
 
     End Sub
@@ -420,6 +424,7 @@ Public Class frmCheckIn
         End If
         objConn.Open()
         dr = objCmd.ExecuteReader()
+        cboBarcode.Items.Clear()
         While dr.Read
             cboBarcode.Items.Add(dr.Item(0))
         End While

@@ -7,6 +7,8 @@ Public Class CheckInTests
             TicketingTests.AddEvent("TA", False)
             TicketingTests.AddStudent("1001", "ANN", "LEE")
             TicketingTests.AddStudent("1002", "BOB", "RAY")
+            TicketingTests.AddStudent("1003", "CY", "GUEST")
+            TestDb.Sql("UPDATE tblStudent SET chrStudentType = 'GUEST' WHERE nbrBarcode = '1003'")
             TestDb.Sql("INSERT INTO tblTransaction (nbrStudentKey, nbrEventID, chrItem, chrFeesLevel, curAmountPaid, chrPaymentStatus, dtmTxCreated, chrTxRecSts) VALUES (1, 1, 'Ticket', 'STUDENT', 12, 'PAID', ?, 'ACTIVE')", Now)
             Tickets.putEventIntoMemory(1)
             Using f As New Tickets.frmCheckIn
@@ -16,6 +18,9 @@ Public Class CheckInTests
                 Scan(f, "1001")
                 Assert.Equal("WARNING! Already Checked In", f.lblMessages.Text)
                 Scan(f, "1002")
+                Assert.Equal("ERROR! No Ticket", f.lblMessages.Text)
+                ' A type with no fee of its own, such as a guest's, is refused without a ticket too.
+                Scan(f, "1003")
                 Assert.Equal("ERROR! No Ticket", f.lblMessages.Text)
                 f.closeBtn = True
             End Using
