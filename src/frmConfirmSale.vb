@@ -61,10 +61,11 @@ Public Class frmConfirmSale
             printReceipt = False
             btnOK.Enabled = True
             MsgBox("Problem with printer")
+            Return
         End Try
 
 
-        ' The dialog closes with OK whether or not printing went through.
+        ' The dialog closes with OK once printing has gone through.
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
         wConfirmed = True
@@ -235,6 +236,12 @@ Public Class frmConfirmSale
         printReceipt = False
         btnOK.Enabled = True
 
+        fPrintSchool.Dispose()
+        fPrintName.Dispose()
+        fPrintText.Dispose()
+        fPrintFooter.Dispose()
+        fPrintBarcode.Dispose()
+
 
     End Sub
 
@@ -243,17 +250,22 @@ Public Class frmConfirmSale
         Dim connectionString As String = My.Settings.TicketDBConnectionString1
         Dim sqlQuery As String = "SELECT MAX(lngzTicketID) from tblTransaction"
 
+        Dim dbCon As New System.Data.OleDb.OleDbConnection(connectionString)
         Try
 
-            Dim dbCon As New System.Data.OleDb.OleDbConnection(connectionString)
             dbCon.Open()
             Dim dbCmd As New System.Data.OleDb.OleDbCommand(sqlQuery, dbCon)
-            ' Any error here, including an empty table whose MAX comes back null, leaves wTicket
-            ' as it was.
-            wTicket = CLng(dbCmd.ExecuteScalar)
+            ' An empty table, whose MAX comes back null, counts as 0; any other error is
+            ' passed on so no ticket is printed with a stale number.
+            Dim maxId As Object = dbCmd.ExecuteScalar
+            If maxId Is Nothing OrElse IsDBNull(maxId) Then
+                wTicket = 0
+            Else
+                wTicket = CLng(maxId)
+            End If
 
+        Finally
             dbCon.Close()
-        Catch exc As Exception
         End Try
     End Sub
 
