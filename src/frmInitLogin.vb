@@ -79,6 +79,7 @@ Public Class frmInitLogin
                 frmMenu.Show()
                 Me.Close()
             Catch ex As Exception
+                dr.RejectChanges()
                 MsgBox("Problem writing to Users table. Click Cancel.")
             End Try
 
