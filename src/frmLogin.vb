@@ -35,7 +35,6 @@ Public Class frmLogin
         Else
             CheckDatabase()                                             ' see if There
 
-            OK = True
             If OK = False Then
                 Application.Exit()
                 Return
@@ -163,11 +162,14 @@ Public Class frmLogin
         connTicket = New System.Data.OleDb.OleDbConnection(pstr)
         connTicket.open()
         oCMD = New System.Data.OleDb.OleDbCommand(lcmdText, connTicket)
-        oCMD.Parameters.AddWithValue("@chrLogUser", cboUser.Text)
-        oCMD.Parameters.AddWithValue("@dtmLogin", CStr(Now()))
-        oCMD.ExecuteNonQuery()
-        oCMD.CommandText = lcmdText
-        connTicket.close()
+        Try
+            oCMD.Parameters.AddWithValue("@chrLogUser", cboUser.Text)
+            oCMD.Parameters.AddWithValue("@dtmLogin", CStr(Now()))
+            oCMD.ExecuteNonQuery()
+            oCMD.CommandText = lcmdText
+        Finally
+            connTicket.close()
+        End Try
     End Sub
 
     Private Sub getUserNames()
@@ -181,14 +183,19 @@ Public Class frmLogin
         conn = New System.Data.OleDb.OleDbConnection(strConn)
 
         cmd = New System.Data.OleDb.OleDbCommand(strSQL, conn)
-        conn.Open()
-        dr = cmd.ExecuteReader
+        dr = Nothing
+        Try
+            conn.Open()
+            dr = cmd.ExecuteReader
 
-        ' Read data. 
-        While dr.Read
-            cboUser.Items.Add(dr.Item(0))
-        End While
-        conn.Close()
+            ' Read data. 
+            While dr.Read
+                cboUser.Items.Add(dr.Item(0))
+            End While
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            conn.Close()
+        End Try
     End Sub
 
     Private Sub txtPwd_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPwd.KeyUp
