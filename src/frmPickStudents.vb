@@ -15,7 +15,8 @@ Public Class frmPickStudents
         ' OLE DB binds ? placeholders by position, so the parameter name is ignored; appending ""
         ' makes a Nothing year bind as a string.
         cmdSelect.Parameters.AddWithValue("@SchoolYear", wEventYear & "")
-        Dim drResults As OleDbDataReader    ' Declaring an OleDbDataReader Object
+        Dim drResults As OleDbDataReader = Nothing    ' Declaring an OleDbDataReader Object
+        Try
         oleCNT.Open()                       ' Opening The Database Connection
         drResults = cmdSelect.ExecuteReader ' Getting Results
         While drResults.Read()  ' Execute the Code While There Are More Rows
@@ -23,6 +24,9 @@ Public Class frmPickStudents
             ListView1.Items.Add(drResults(0))
         End While
 
-        oleCNT.Close()                   ' Close the Database Connection
+        Finally
+            If drResults IsNot Nothing Then drResults.Close()
+            oleCNT.Close()                   ' Close the Database Connection
+        End Try
     End Sub
 End Class
