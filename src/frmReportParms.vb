@@ -53,15 +53,15 @@ Public Class frmReportParms
 
     ''' <summary>
     ''' Turns the picker's short-date text into "yyyy,m,d" without adding zero padding, so
-    ''' "m/d/yyyy" becomes "yyyy,m,d". It expects slash separators in month, day, year order; text
-    ''' with fewer than three parts throws at the index lookups.
+    ''' "m/d/yyyy" becomes "yyyy,m,d". It reads the text in the current culture's date format;
+    ''' text that is not a date throws when parsed.
     ''' </summary>
     Private Function cvtDate(ByVal dt As String) As String
         Dim dSF As Char() = New Char(0) {}
         dSF(0) = "/"c
         Dim dVals() As String
         Dim wMM, wDD, wYYYY As String
-        dVals = dt.Split(dSF)
+        dVals = Date.Parse(dt).ToString("M/d/yyyy", System.Globalization.CultureInfo.InvariantCulture).Split(dSF)
         wMM = dVals(0)
         wDD = dVals(1)
         wYYYY = dVals(2)
