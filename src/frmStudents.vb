@@ -205,11 +205,15 @@ Public Class frmStudents
     End Sub
 
     Private Sub ChrFirstNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChrFirstNameTextBox.TextChanged
-        DtmStuUpdatedTextBox.Text = Now()
+        If ChrFirstNameTextBox.Focused Then
+            DtmStuUpdatedTextBox.Text = Now()
+        End If
     End Sub
 
     Private Sub ChrLastNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChrLastNameTextBox.TextChanged
-        DtmStuUpdatedTextBox.Text = Now()
+        If ChrLastNameTextBox.Focused Then
+            DtmStuUpdatedTextBox.Text = Now()
+        End If
     End Sub
 
     Private Sub ChangeYear(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSelYear.SelectedIndexChanged
@@ -241,12 +245,12 @@ Public Class frmStudents
             ChrRecStatusTextBox.Text = "ACTIVE"
         End If
 
+        DtmStuUpdatedTextBox.Text = Now
+        bsStudents.EndEdit()
+
         ' Once the row is committed with the new status, it no longer matches stuStatus and drops
         ' out of the list.
         setFilter()
-
-        DtmStuUpdatedTextBox.Text = Now
-        bsStudents.EndEdit()
         TblStudentDataGridView.Refresh()
         TblStudentDataGridView.Focus()
 

@@ -70,6 +70,7 @@ Public Class StudentsSaveTests
                 Assert.Equal(3, f.TblStudentDataGridView.Rows.Count)
                 For Each student As Tickets.TicketDBDataSet.tblStudentRow In f.TicketDBDataSet.tblStudent
                     Assert.Equal(created.AddDays(CInt(student.nbrBarcode)), student.dtmStuCreated)
+                    Assert.True(student.IsdtmStuUpdatedNull())
                 Next
                 f.CloseBtn = True
             End Using
@@ -106,13 +107,13 @@ Public Class StudentsSaveTests
                 f.TblStudentDataGridView.CurrentCell = f.TblStudentDataGridView.Rows(3).Cells(0)
                 f.btnStatus.PerformClick()
                 Assert.Equal("GARCIA", f.ChrLastNameTextBox.Text)
-                Assert.Equal("GARCIA, ANN", f.txtName.Text)
+                Assert.Equal("ANN GARCIA", f.txtName.Text)
                 ' Make Active on the first of two: HILL takes FOX's place without the position moving. It then empties
                 ' the inactive list; the active list then shows all five again.
                 f.btnActive.PerformClick()
                 f.TblStudentDataGridView.CurrentCell = f.TblStudentDataGridView.Rows(0).Cells(0)
                 f.btnStatus.PerformClick()
-                Assert.Equal("HILL, ANN", f.txtName.Text)
+                Assert.Equal("ANN HILL", f.txtName.Text)
                 f.btnStatus.PerformClick()
                 Assert.Equal("ACTIVE", t(4).chrRecStatus)
                 f.btnActive.PerformClick()
