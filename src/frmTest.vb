@@ -12,11 +12,11 @@ Public Class frmTest
         Dim registrationnumber As String
         Dim schoolname As String
         Dim mac As String
-        Dim mySR As StreamReader
+        Dim mySR As StreamReader = Nothing
         Dim response As String
-        Dim myStream As Stream
+        Dim myStream As Stream = Nothing
         Dim myReq As WebRequest
-        Dim myHttpWebResponse As HttpWebResponse
+        Dim myHttpWebResponse As HttpWebResponse = Nothing
         Dim strMyHttpResponseMessages As String
         registrationnumber = My.Settings.RegNumber
 
@@ -36,24 +36,29 @@ Public Class frmTest
         ' clicked again until the reply has been read.
         Me.Enabled = False
         ' Only the registration code and school name are trimmed; the mac value goes into the
-        ' query as typed.
-        Dim myUrl As String = "http://registration.example/scripts/registration_code.php?install_regcode=" & Trim(registrationnumber) & "&install_computer=" & mac & "&install_school=" & Trim(schoolname) & " "
+        ' query untrimmed.
+        Dim myUrl As String = "http://registration.example/scripts/registration_code.php?install_regcode=" & Uri.EscapeDataString(Trim(registrationnumber)) & "&install_computer=" & Uri.EscapeDataString(mac) & "&install_school=" & Uri.EscapeDataString(Trim(schoolname)) & " "
 
         MsgBox(myUrl)
-        myReq = WebRequest.Create(myUrl) 'create
-        myHttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)  'response
+        Try
+            myReq = WebRequest.Create(myUrl) 'create
+            myHttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)  'response
 
-        ' The status text is shown first, and the body is appended under it.
-        TextBox1.Text = myHttpWebResponse.StatusDescription 'status code (ex: ok)
-        myStream = myHttpWebResponse.GetResponseStream()
-        mySR = New StreamReader(myStream)  'read the web page
-        response = mySR.ReadToEnd()
-        TextBox1.Text = TextBox1.Text & vbCrLf & "Response:" & response
-        mySR.Close()
-        myStream.Close()
-        ' Closing the response releases the connection for the next request.
-        myHttpWebResponse.Close()
-        Me.Enabled = True
+            ' The status text is shown first, and the body is appended under it.
+            TextBox1.Text = myHttpWebResponse.StatusDescription 'status code (ex: ok)
+            myStream = myHttpWebResponse.GetResponseStream()
+            mySR = New StreamReader(myStream)  'read the web page
+            response = mySR.ReadToEnd()
+            TextBox1.Text = TextBox1.Text & vbCrLf & "Response:" & response
+        Catch ex As WebException
+            TextBox1.Text = ex.Message
+        Finally
+            If mySR IsNot Nothing Then mySR.Close()
+            If myStream IsNot Nothing Then myStream.Close()
+            ' Closing the response releases the connection for the next request.
+            If myHttpWebResponse IsNot Nothing Then myHttpWebResponse.Close()
+            Me.Enabled = True
+        End Try
 
     End Sub
 
@@ -68,19 +73,24 @@ Public Class frmTest
         Dim myUrl As String = "http://registration.example/scripts/xml/transaction.xml"
 
 
-        myReq = WebRequest.Create(myUrl)
-        myHttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)
+        Try
+            myReq = WebRequest.Create(myUrl)
+            myHttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)
 
-        TextBox2.Text = myHttpWebResponse.StatusDescription
-        myStream = myHttpWebResponse.GetResponseStream()
-        mySR = New StreamReader(myStream)
-        response = mySR.ReadToEnd()
+            TextBox2.Text = myHttpWebResponse.StatusDescription
+            myStream = myHttpWebResponse.GetResponseStream()
+            mySR = New StreamReader(myStream)
+            response = mySR.ReadToEnd()
 
-        TextBox2.Text = TextBox2.Text & vbCrLf & "Response:" & response
-        mySR.Close()
-        myStream.Close()
-        myHttpWebResponse.Close()
-        Me.Enabled = True
+            TextBox2.Text = TextBox2.Text & vbCrLf & "Response:" & response
+            mySR.Close()
+            myStream.Close()
+            myHttpWebResponse.Close()
+        Catch ex As WebException
+            TextBox2.Text = ex.Message
+        Finally
+            Me.Enabled = True
+        End Try
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -121,11 +131,14 @@ Public Class frmTest
 
         ' The command needs an open connection, or ExecuteNonQuery throws.
         m_cnDatabase.open()
-        Dim cmdToExecute As OleDb.OleDbCommand
+        Try
+            Dim cmdToExecute As OleDb.OleDbCommand
 
-        cmdToExecute = New OleDb.OleDbCommand(sqlString, m_cnDatabase)
-        cmdToExecute.ExecuteNonQuery()
-        cmdToExecute.CommandText = sqlString
-        m_cnDatabase.Close()
+            cmdToExecute = New OleDb.OleDbCommand(sqlString, m_cnDatabase)
+            cmdToExecute.ExecuteNonQuery()
+            cmdToExecute.CommandText = sqlString
+        Finally
+            m_cnDatabase.Close()
+        End Try
     End Sub
 End Class
