@@ -337,6 +337,7 @@ Public Class frmTicketing
             End If
             Dim myConnection As Object = New OleDbConnection(dbConnString)
             myConnection.open()
+            Try
             Dim comm As New OleDb.OleDbCommand(strSQL, myConnection)
             ' OLE DB parameters are bound by position, not by name. These four must stay in the
             ' same order as the ? marks in both INSERT texts: item, fees level, payment status,
@@ -347,7 +348,9 @@ Public Class frmTicketing
             comm.Parameters.AddWithValue("?", RecStatus)
             comm.ExecuteNonQuery()
             comm.CommandText = strSQL
+            Finally
             myConnection.close()
+            End Try
         End If
         btnNoID.Enabled = True
         If wTandGo = True Then
@@ -377,6 +380,7 @@ Public Class frmTicketing
         myCommand.Parameters.AddWithValue("?", If(wEventYear, ""))
         Dim myReader As OleDbDataReader
         myReader = myCommand.ExecuteReader()
+        Try
         While (myReader.Read())
             ' whichSQL is changed to "null" after the first row, so only the first matching row
             ' fills the fields. If no row matches, StudentKey, the name boxes and RecStatus keep
@@ -410,14 +414,17 @@ Public Class frmTicketing
             End If
 
         End While
+        Finally
         myReader.Close()
         myConnection.close()
+        End Try
     End Sub
     Private Sub writeGuestID()
-        Dim sYear As String = SchoolYear()
+        Dim sYear As String = wEventYear
         Dim dbConnString As String = My.Settings.TicketDBConnectionString1
         Dim myConnection As Object = New OleDbConnection(dbConnString)
         myConnection.open()
+        Try
 
         ' Guests are stored with type GUEST, grade 99 and permission YES, and the host name goes
         ' in chrSpare. The five ? marks bind by position: year, barcode, first name, last name,
@@ -437,7 +444,9 @@ Public Class frmTicketing
         comm.ExecuteNonQuery()
         comm.CommandText = strSQL
 
+        Finally
         myConnection.close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -742,8 +751,8 @@ Public Class frmTicketing
                 StuType = txtStudentType.Text
                 EnableButtons(True, StuType)
             End If
+            e.Handled = True
         End If
-        e.Handled = True
     End Sub
     Private Sub cboHost_Enter(sender As Object, e As System.EventArgs) Handles cboHost.Enter
         ' Scanning is locked while a host is entered. ConfirmSale and buttonAction unlock it

@@ -37,6 +37,9 @@ Public Class TicketingTests
             AddStudent("1001", "ANN", "LEE")
             AddStudent("1002", "BOB", "RAY")
             AddStudent("Y10004", "OLD", "GUEST")
+            ' The event falls in next school year, and so do its students.
+            TestDb.Sql("UPDATE tblEvent SET dtmEventDate = ?", Today.AddYears(1))
+            TestDb.Sql("UPDATE tblStudent SET chrSchoolYear = ?", Tickets.EventYear(CStr(Today.AddYears(1))))
             Tickets.putEventIntoMemory(1)
             Using m As New Modals(AddressOf Confirm), f As New Tickets.frmTicketing
                 f.Show()
