@@ -135,7 +135,7 @@ Public Class DataTests
         End Using
     End Sub
 
-    ' A ticket as frmAdmin.4 records it: the student with a quoted '?' grade, then the amount as
+    ' A ticket as frmAdmin's pre-load (LoadEvent) records it: the student with a quoted '?' grade, then the amount as
     ' currency text and the time as text inside the SQL.
     Private Shared Sub SellTicket()
         TestDb.Sql("INSERT INTO tblEvent (chrEventName) VALUES (?)", "Prom")
