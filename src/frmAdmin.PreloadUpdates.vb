@@ -140,15 +140,15 @@ errHandler:
 
     Private Sub createTransaction()
         Dim strConn As String = My.Settings.TicketDBConnectionString1
-        Dim selectCmd
+        Dim conn
 
-        selectCmd = New OleDb.OleDbConnection(strConn)
-        selectCmd.open()
+        conn = New OleDb.OleDbConnection(strConn)
+        conn.open()
 
         ' If a ticket already exists for this student and event, none is added. Loading the same
         ' IDs twice gives one ticket per student.
         Dim findRecord As String = "SELECT * from tblTransaction WHERE nbrStudentKey = " & StudentKey & " AND nbrEventID = " & wEventID
-        Dim Cmd2 As New OleDbCommand(findRecord, selectCmd)
+        Dim Cmd2 As New OleDbCommand(findRecord, conn)
         Cmd2.CommandText = findRecord
         Dim rows As OleDbDataReader = Cmd2.ExecuteReader
         Dim itemFound As Boolean = False
@@ -169,7 +169,7 @@ errHandler:
                 "PAID" & "',  '" & _
                 Now() & "', '" & "ACTIVE" & "')"
 
-            Dim Cmd As New OleDbCommand(mySQL, selectCmd)
+            Dim Cmd As New OleDbCommand(mySQL, conn)
             ' The only ? is chrFeesLevel, filled from pStuType. The amount goes in as the currency
             ' text built by calcAmountDue.
             Cmd.Parameters.AddWithValue("@stuType", If(pStuType, ""))
@@ -181,7 +181,7 @@ errHandler:
 
         End If
 
-        selectCmd.close()
+        conn.close()
     End Sub
 
     ''' <summary>
@@ -340,8 +340,8 @@ errHandler:
         pb1.Value = 0
         totRecs = 0
         Dim strValues() As Char = New Char(0) {","}
-        Dim selectCmd As OleDbConnection
-        selectCmd = New OleDb.OleDbConnection(strConn)
+        Dim conn As OleDbConnection
+        conn = New OleDb.OleDbConnection(strConn)
 
         Dim cmd1 As OleDbCommand
         Dim fStream As System.IO.FileStream
@@ -375,7 +375,7 @@ errHandler:
 
         fStream = New System.IO.FileStream(pathName, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.ReadWrite)
         sReader = New System.IO.StreamReader(fStream)
-        selectCmd.Open()
+        conn.Open()
         ' Each line's first comma field is taken as a barcode and applied as one UPDATE. Every
         ' line is applied, with no header skip. A barcode with no match changes nothing and,
         ' unlike LoadEvent, is not added.
@@ -404,7 +404,7 @@ errHandler:
 
                     End Select
 
-                    cmd1 = New OleDb.OleDbCommand(strSQL, selectCmd)
+                    cmd1 = New OleDb.OleDbCommand(strSQL, conn)
                     cmd1.CommandText = strSQL
                     ' Parameter order is value, barcode, year, matching the three ? marks.
                     cmd1.Parameters.AddWithValue("@value", cboValues.Text)
@@ -421,7 +421,7 @@ errHandler:
             End If
 
         End While
-        selectCmd.close()
+        conn.close()
         sReader.Close()
 
 

@@ -106,16 +106,16 @@ Public Class frmAttendees
         Me.tbNbrChk.Text = 0
         Try
             Dim connString1 As String = My.Settings.TicketDBConnectionString1
-            Dim cnString1 As New OleDb.OleDbConnection(connString1)
-            cnString1.Open()
+            Dim conn As New OleDb.OleDbConnection(connString1)
+            conn.Open()
             Dim sqlString As String = _
                    "SELECT COUNT(lngzTicketID) from tblTransaction WHERE nbrEventID = ?"
-            Dim cm1 As New OleDb.OleDbCommand(sqlString, cnString1)
+            Dim cm1 As New OleDb.OleDbCommand(sqlString, conn)
             cm1.Parameters.AddWithValue("?", CInt(wEventID))
             ' The COUNT result converts to Decimal here, and back to text on the next line.
             Dim Y1 As Decimal = cm1.ExecuteScalar
             Me.tbNbrTix.Text = Y1
-            cnString1.Close()
+            conn.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -123,15 +123,15 @@ Public Class frmAttendees
         Me.tbNbrRef.Text = 0
         Try
             Dim connString1 As String = My.Settings.TicketDBConnectionString1
-            Dim cnString1 As New OleDb.OleDbConnection(connString1)
-            cnString1.Open()
+            Dim conn As New OleDb.OleDbConnection(connString1)
+            conn.Open()
             Dim sqlString As String = _
                    "SELECT COUNT(lngzTicketID) from tblTransaction WHERE nbrEventID = ? and curRefundAmount > " & 0
-            Dim cm1 As New OleDb.OleDbCommand(sqlString, cnString1)
+            Dim cm1 As New OleDb.OleDbCommand(sqlString, conn)
             cm1.Parameters.AddWithValue("?", CInt(wEventID))
             Dim Y1 As Decimal = cm1.ExecuteScalar
             Me.tbNbrRef.Text = Y1
-            cnString1.Close()
+            conn.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -139,15 +139,15 @@ Public Class frmAttendees
         Me.tbNbrChk.Text = 0
         Try
             Dim connString1 As String = My.Settings.TicketDBConnectionString1
-            Dim cnString1 As New OleDb.OleDbConnection(connString1)
-            cnString1.Open()
+            Dim conn As New OleDb.OleDbConnection(connString1)
+            conn.Open()
             Dim sqlString As String = _
                    "SELECT COUNT(lngzTicketID) from tblTransaction WHERE nbrEventID = ? and chrCheckedIn = True"
-            Dim cm1 As New OleDb.OleDbCommand(sqlString, cnString1)
+            Dim cm1 As New OleDb.OleDbCommand(sqlString, conn)
             cm1.Parameters.AddWithValue("?", CInt(wEventID))
             Dim Y1 As Decimal = cm1.ExecuteScalar
             Me.tbNbrChk.Text = Y1
-            cnString1.Close()
+            conn.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -164,11 +164,11 @@ Public Class frmAttendees
             End If
             Dim bolSold As Boolean = False
             Dim connString As String = My.Settings.TicketDBConnectionString1
-            Dim cnString As New OleDb.OleDbConnection(connString)
-            cnString.Open()
+            Dim conn As New OleDb.OleDbConnection(connString)
+            conn.Open()
             Dim sqlString As String = _
                    "SELECT * from tblTransaction WHERE lngzTicketID = " & CInt(LngzTicketIdTextBox.Text)
-            Dim cm As New OleDb.OleDbCommand(sqlString, cnString)
+            Dim cm As New OleDb.OleDbCommand(sqlString, conn)
             Dim aReader As OleDb.OleDbDataReader = cm.ExecuteReader()
             Dim curAmnt As Decimal
             Dim curRef As Decimal
@@ -195,7 +195,7 @@ Public Class frmAttendees
                 Try
                     sqlString = _
                     "DELETE FROM tblTransaction WHERE lngzTicketID = " & CInt(LngzTicketIdTextBox.Text)
-                    Dim cmD As New OleDb.OleDbCommand(sqlString, cnString)
+                    Dim cmD As New OleDb.OleDbCommand(sqlString, conn)
                     cmD.ExecuteNonQuery()
                     cmD.CommandText = sqlString
                 Catch ex As Exception
@@ -204,7 +204,7 @@ Public Class frmAttendees
             Else
                 MsgBox("Cannot delete because student paid.")
             End If
-            cnString.Close()
+            conn.Close()
             ' Closes whether or not the delete ran. closeBtn is False, so FormClosing also reopens
             ' the previous form.
             Me.Close()
