@@ -116,6 +116,10 @@ Public Class frmAttendees2
     End Sub
 
     Private Sub btnCheckout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckout.Click
+        If LngzTicketIdTextBox.Text = "" Then
+            MsgBox("No students to select")
+            Exit Sub
+        End If
         DtmTxUpdatedTextBox.Text = Now()
         ' Attendance is timed from the transaction creation time, and CDate throws if that box is
         ' empty.

@@ -79,6 +79,15 @@ Public Class AttendeesTests
                 list.btnCheckout.PerformClick()
                 list.closeBtn = True
             End Using
+            ' With no one on the list, Check Out says so.
+            Tickets.Module1.wEventID = 2
+            Using m As New Modals, empty As New Tickets.frmAttendees2
+                empty.Show()
+                Tickets.My.MyApplication.writeOnChange(empty)
+                empty.btnCheckout.PerformClick()
+                Assert.Equal({"No students to select"}, m.Messages)
+                empty.closeBtn = True
+            End Using
             Dim r As Object = TestDb.Sql("SELECT chrTxRecSts, curRefundAmount FROM tblTransaction WHERE nbrStudentKey = 2")
             Assert.True(r.Read())
             Assert.Equal("INACTIVE", r(0))
