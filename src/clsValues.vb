@@ -63,8 +63,8 @@ Public Class clsValues
     End Sub
 
     Public Sub readValue()
-        ' found and returnCode are cleared first; returnCode is set to 1 only when a row matches. Without a match,
-        ' data and desc keep their prior values.
+        ' found and returnCode are cleared first, and returnCode becomes 1 only when a row matches.
+        ' Without a match, data and desc keep their prior values.
         found = False
         mReturn = 0
         Dim Conn As Object
