@@ -199,14 +199,14 @@ Public Class clsStudent
             mBarcode = rdr("nbrBarcode")
             mFirstName = rdr("chrFirstName")
             mLastName = rdr("chrLastName")
-            mStuType = "chrStudentTYpe"
+            mStuType = rdr("chrStudentType")
             mGrade = rdr("chrGrade")
             mPermission = rdr("chrPermission")
             ' chrSpare (the host) is Null for most students: CreateStudent leaves it unset.
             mHost = rdr("chrSpare") & ""
             mDateCreated = rdr("dtmStuCreated")
             mDateUpdated = rdr("dtmStuUpdated")
-            mRecStatus = "chrRecStatus"
+            mRecStatus = rdr("chrRecStatus")
 
             mReturn = True
 
@@ -238,14 +238,14 @@ Public Class clsStudent
             mBarcode = rdr("nbrBarcode")
             mFirstName = rdr("chrFirstName")
             mLastName = rdr("chrLastName")
-            mStuType = "chrStudentTYpe"
+            mStuType = rdr("chrStudentType")
             mGrade = rdr("chrGrade")
             mPermission = rdr("chrPermission")
             ' chrSpare (the host) is Null for most students: CreateStudent leaves it unset.
             mHost = rdr("chrSpare") & ""
             mDateCreated = rdr("dtmStuCreated")
             mDateUpdated = rdr("dtmStuUpdated")
-            mRecStatus = "chrRecStatus"
+            mRecStatus = rdr("chrRecStatus")
 
             mReturn = True
 

@@ -10,6 +10,10 @@ Public Class DataTests
             Assert.NotEqual(0, r.returnCode)
             Assert.Equal("ANN", r.FirstName)
             Assert.Equal(Today, CDate(r.DateCreated).Date)
+            Assert.Equal("STUDENT ACTIVE", r.StudentType & " " & r.RecStatus)
+            Dim k As New Tickets.clsStudent With {.StudentKey = r.StudentKey}
+            k.ReadStudentByKey()
+            Assert.Equal("00123 STUDENT ACTIVE", k.Barcode & " " & k.StudentType & " " & k.RecStatus)
             r.CheckStudentExists()
             Assert.NotEqual(0, r.returnCode)
             r.Barcode = "123"
