@@ -77,6 +77,7 @@ Public Class frmInitLogin
                 My.Settings.Init = False
                 My.Settings.Save()
                 frmMenu.Show()
+                Me.DialogResult = DialogResult.OK
                 Me.Close()
             Catch ex As Exception
                 dr.RejectChanges()

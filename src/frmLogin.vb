@@ -40,13 +40,15 @@ Public Class frmLogin
                 Return
             End If
             If wFirstTime Then
-                frmInitLogin.ShowDialog()
+                Dim created As Boolean = frmInitLogin.ShowDialog() = DialogResult.OK
                 My.Settings.FirstTime = False
                 My.Settings.Save()
-                frmMenu.Show()
-                CloseApp = False
-                Me.Close()
-                Return
+                If created Then                                         ' else sign in below, as Admin if need be
+                    frmMenu.Show()
+                    CloseApp = False
+                    Me.Close()
+                    Return
+                End If
             End If
             calcDaysFromInstall()                                           ' trial period
             If My.Settings.Session = False Then

@@ -55,6 +55,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FirstRunCancelledLeadsToTheLoginNotTheMenu()
+        Using db As TestDb = TestDb.Fresh(), m As New Modals(Sub(f) If TypeOf f Is Tickets.frmInitLogin Then f.BeginInvoke(Sub() CType(f, Tickets.frmInitLogin).btnCancel.PerformClick()) Else f.DialogResult = DialogResult.Cancel)
+            s.RunMode = "Run" : s.FirstTime = True : s.Mode = "DEMO" : s.Session = True
+            Start()
+            Assert.StartsWith("You may sign in as User(Admin)", m.Last)
+            Assert.False(Tickets.My.MyProject.Forms.frmMenu.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DatabaseChosenAtStartOrInAdminIsTheOneUsedNext()
         Using db As TestDb = TestDb.Fresh(), m As New Modals(Sub(f) If TypeOf f Is Tickets.dlgDatabaseNF Then CType(f, Tickets.dlgDatabaseNF).OK_Button.PerformClick() Else f.DialogResult = DialogResult.Cancel)
             Dim chosen As String = s.TicketDBConnectionString1
