@@ -74,6 +74,7 @@ Public Class DataTests
                     Assert.Equal(g.CurrentRow.Cells(0).Value, f.TblUsersBindingSource.Current("chrUserName"))
                 Next
                 g.Rows(0).Cells(1).Value = "secret"
+                Assert.Equal("******", g.Rows(0).Cells(1).FormattedValue)
                 ' The new row is current at once, so what is typed goes into it.
                 f.BindingNavigatorAddNewItem.PerformClick()
                 Assert.Equal(2, g.CurrentRow.Index)
@@ -82,6 +83,7 @@ Public Class DataTests
                 ' The password is still being typed when Save Data, which takes no focus, is clicked.
                 g.CurrentCell = g.Rows(2).Cells(1)
                 g.BeginEdit(True)
+                Assert.True(CType(g.EditingControl, TextBox).UseSystemPasswordChar)
                 g.EditingControl.Text = "pw"
                 f.TblUsersBindingNavigatorSaveItem.PerformClick()
                 ' The grid then shows only the table's rows.
