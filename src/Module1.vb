@@ -201,6 +201,22 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' Shows a grid's password column as *, as every password box of the program does; the cell
+    ''' being edited holds the password itself, masked.
+    ''' </summary>
+    Public Sub maskPasswords(ByVal grid As DataGridView, ByVal column As DataGridViewColumn)
+        AddHandler grid.CellFormatting, Sub(sender As Object, e As DataGridViewCellFormattingEventArgs)
+                                            If e.ColumnIndex = column.Index Then e.Value = New String("*"c, Len(e.Value & ""))
+                                        End Sub
+        AddHandler grid.EditingControlShowing, Sub(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+                                                   Dim tb As TextBox = TryCast(e.Control, TextBox)
+                                                   If tb Is Nothing Then Return
+                                                   tb.UseSystemPasswordChar = grid.CurrentCell.ColumnIndex = column.Index
+                                                   If tb.UseSystemPasswordChar Then tb.Text = grid.CurrentCell.Value & ""
+                                               End Sub
+    End Sub
+
+    ''' <summary>
     ''' Loads the tblEvent row into the event globals. False, with the globals untouched, when the
     ''' event is not on file.
     ''' </summary>

@@ -240,6 +240,7 @@ Partial Class frmAdmin
         Me.ChrPasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsTblUsers, "chrPassword", True))
         Me.ChrPasswordTextBox.Location = New System.Drawing.Point(407, 166)
         Me.ChrPasswordTextBox.Name = "ChrPasswordTextBox"
+        Me.ChrPasswordTextBox.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.ChrPasswordTextBox.ReadOnly = True
         Me.ChrPasswordTextBox.Size = New System.Drawing.Size(21, 20)
         Me.ChrPasswordTextBox.TabIndex = 13

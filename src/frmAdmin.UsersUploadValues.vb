@@ -16,6 +16,7 @@ Partial Public Class frmAdmin
         Me.taTblUsers.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
 
         Me.TblUsersDataGridView.AllowUserToAddRows = False ' Mono's grid corrupts rows it adds itself to a bound table
+        maskPasswords(Me.TblUsersDataGridView, Me.DataGridViewTextBoxColumn2)
         Me.taTblUsers.Fill(Me.TicketDBDataSet.tblUsers)
 
 

@@ -12,20 +12,9 @@ Public Class frmUsers
 
         Me.TblUsersTableAdapter.Connection.ConnectionString = My.Settings.TicketDBConnectionString1
         Me.TblUsersDataGridView.AllowUserToAddRows = False ' Mono's grid corrupts rows it adds itself to a bound table
+        maskPasswords(Me.TblUsersDataGridView, Me.DataGridViewTextBoxColumn2)
         Me.TblUsersTableAdapter.Fill(Me.TicketDBDataSet.tblUsers)
 
-    End Sub
-
-    ' Passwords show as * here, as in every password box of the program; the cell being edited holds the password itself.
-    Private Sub TblUsersDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles TblUsersDataGridView.CellFormatting
-        If e.ColumnIndex = Me.DataGridViewTextBoxColumn2.Index Then e.Value = New String("*"c, Len(e.Value & ""))
-    End Sub
-
-    Private Sub TblUsersDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles TblUsersDataGridView.EditingControlShowing
-        Dim tb As TextBox = TryCast(e.Control, TextBox)
-        If tb Is Nothing Then Return
-        tb.UseSystemPasswordChar = Me.TblUsersDataGridView.CurrentCell.ColumnIndex = Me.DataGridViewTextBoxColumn2.Index
-        If tb.UseSystemPasswordChar Then tb.Text = Me.TblUsersDataGridView.CurrentCell.Value & ""
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

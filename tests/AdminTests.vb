@@ -112,13 +112,15 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub UserLogListsTheNewestLoginFirst()
+    Public Sub UsersShowPasswordsAsStarsAndUserLogListsTheNewestLoginFirst()
         Using TestDb.Fresh()
             TestDb.Sql("INSERT INTO tblUserLog (chrLogUser, dtmLogin) VALUES ('ann', ?)", #1/5/2024 9:00:00 AM#)
             TestDb.Sql("INSERT INTO tblUserLog (chrLogUser, dtmLogin) VALUES ('bob', ?)", #12/20/2023 4:00:00 PM#)
             TestDb.Sql("INSERT INTO tblUserLog (chrLogUser, dtmLogin) VALUES ('cy', ?)", #1/5/2024 2:00:00 PM#)
             Using f As New Tickets.frmAdmin
                 f.Show()
+                f.TabControl1.SelectTab(f.TabPage2)
+                Assert.Equal("*****", f.TblUsersDataGridView.Rows(0).Cells(1).FormattedValue)
                 f.TabControl1.SelectTab(f.TabPage3)
                 Assert.Equal({"cy", "ann", "bob"}, f.TblUserLogDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells(0).Value))
             End Using
