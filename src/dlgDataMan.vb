@@ -37,7 +37,7 @@ Public Class dlgDataMan
 
 
         While Sql_Reader.Read()
-            If UCase(tbPassword.Text) = UCase(Sql_Reader.Item("chrPassword")) Then
+            If Not IsDBNull(Sql_Reader.Item("chrPassword")) AndAlso UCase(tbPassword.Text) = UCase(Sql_Reader.Item("chrPassword")) Then
                 found = True
                 Exit While
             End If

@@ -90,7 +90,7 @@ Public Class frmLogin
 
             If LCase(Me.cboUser.Text) = LCase(ORow.chrUserName) Then
                 LoginOK = "YES"
-                If LCase(Me.txtPwd.Text) = LCase(ORow.chrPassword) Then
+                If Not ORow.IschrPasswordNull AndAlso LCase(Me.txtPwd.Text) = LCase(ORow.chrPassword) Then
                     PwdOK = "YES"
                     procStatus = UCase(ORow.chrStatus)
                     wUser = Me.cboUser.Text

@@ -62,7 +62,7 @@ Public Class frmRefundPwd
 
         Do While dbReader.Read()
 
-            If UCase(Me.tbPassword.Text) = UCase(dbReader.Item("chrPassword")) Then
+            If Not IsDBNull(dbReader.Item("chrPassword")) AndAlso UCase(Me.tbPassword.Text) = UCase(dbReader.Item("chrPassword")) Then
                 matchFound = True
                 Exit Do
             End If

@@ -138,6 +138,9 @@ Public Class AdminTests
             TestDb.Sql("INSERT INTO tblStudent (chrSchoolYear, nbrBarcode, chrLastName) VALUES (?, '100', 'LEE')", Tickets.SchoolYear())
             TestDb.Sql("INSERT INTO tblTransaction (nbrStudentKey, nbrEventID, chrCheckedIn, dteCheckInTime) VALUES (1, 1, 1, ?)", Now)
             TestDb.Sql("INSERT INTO tblTransaction (nbrStudentKey, nbrEventID) VALUES (1, 2)")
+            ' The first administrator in the table was saved with no password.
+            TestDb.Sql("UPDATE tblUsers SET chrPassword = NULL WHERE chrUserName = 'Admin'")
+            TestDb.Sql("INSERT INTO tblUsers (chrUserName, chrPassword, blnAdmin, chrStatus) VALUES ('boss', 'admin', 1, 'ACTIVE')")
             Dim deletions As String = s.FilesPathName & "Deletions"
             Using m As New Modals(Sub(d)
                                       CType(d, Tickets.dlgDataMan).tbPassword.Text = "admin"

@@ -10,6 +10,8 @@ Public Class AttendeesTests
                 TestDb.Sql("INSERT INTO tblTransaction (nbrStudentKey, nbrEventID, curAmountPaid, dtmTxCreated) VALUES ((SELECT MAX(lngzStuKey) FROM tblStudent), 1, 5, ?)", Now)
             Next
             Tickets.Module1.wEventID = 1
+            ' An administrator saved in Users with no password.
+            TestDb.Sql("INSERT INTO tblUsers (chrUserName, blnAdmin, chrStatus) VALUES ('nopw', 1, 'ACTIVE')")
             Using m As New Modals(Sub(f)
                                       Dim pwd As Tickets.frmRefundPwd = f
                                       ' Clicked from the message loop, where Modals can answer the message box a wrong password opens.

@@ -7,10 +7,12 @@ Public Class LoginTests
         Using db As TestDb = TestDb.Fresh(), m As New Modals
             ' A user added in Users has no status until Admin makes it active.
             TestDb.Sql("INSERT INTO tblUsers (chrUserName, chrPassword, blnAdmin, chrStatus) VALUES ('newbie', 'pw', ?, ?)", DBNull.Value, DBNull.Value)
+            ' One saved in Users with no password.
+            TestDb.Sql("INSERT INTO tblUsers (chrUserName, chrStatus) VALUES ('nopw', 'ACTIVE')")
             s.RunMode = "Run" : s.FirstTime = False : s.Mode = "DEMO" : s.Session = True
             Using f As New Tickets.frmLogin
                 f.Show()
-                For Each attempt As String() In {({"nobody", "admin"}), ({"Admin", "wrong"}), ({"newbie", "pw"}), ({"Admin", "wrong"}), ({"Admin", "admin"})}
+                For Each attempt As String() In {({"nobody", "admin"}), ({"Admin", "wrong"}), ({"newbie", "pw"}), ({"nopw", ""}), ({"Admin", "admin"})}
                     f.cboUser.Text = attempt(0)
                     f.txtPwd.Text = attempt(1)
                     f.btnOkay.PerformClick()
